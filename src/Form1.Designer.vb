@@ -1,0 +1,57 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Device_Label_VM_numentries As System.Windows.Forms.Label
+    Friend WithEvents Patch_Label_Name As System.Windows.Forms.Label
+    Friend WithEvents Relay_GroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents Relay_CheckBox1 As System.Windows.Forms.CheckBox
+    Friend WithEvents Relay_CheckBox7 As System.Windows.Forms.CheckBox
+    Friend WithEvents Relay_CheckBox6 As System.Windows.Forms.CheckBox
+    Friend WithEvents Relay_CheckBox5 As System.Windows.Forms.CheckBox
+    Friend WithEvents Relay_CheckBox4 As System.Windows.Forms.CheckBox
+    Friend WithEvents Relay_CheckBox3 As System.Windows.Forms.CheckBox
+    Friend WithEvents Relay_CheckBox2 As System.Windows.Forms.CheckBox
+    Friend WithEvents Relay_CheckBox8 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox2 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox
+    Friend WithEvents Patch_MIDI_GroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents Patch_Label_MIDI_Value As System.Windows.Forms.Label
+    Friend WithEvents Patch_Label_MIDIEvent As System.Windows.Forms.Label
+    Friend WithEvents Patch_Label_MIDI_Type As System.Windows.Forms.Label
+    Friend WithEvents Patch_Label_MIDI_BS As System.Windows.Forms.Label
+    Friend WithEvents Patch_ComboBox_entry As System.Windows.Forms.ComboBox
+    Friend WithEvents Patch_ComboBox_type As System.Windows.Forms.ComboBox
+    Friend WithEvents Patch_ComboBox_BS As System.Windows.Forms.ComboBox
+    Friend WithEvents Patch_Numeric_high As System.Windows.Forms.NumericUpDown
+    Friend WithEvents TabMasterCue As System.Windows.Forms.TabPage
+    Friend WithEvents Cue_Label_Name As System.Windows.Forms.Label
+    Friend WithEvents Cuelist_TextBox_Name As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents Cue_ListBox As System.Windows.Forms.ListBox
+    Friend WithEvents Cuelist_ListBox As System.Windows.Forms.ListBox
+    Friend WithEvents Cue_Combo_PatchSelect As System.Windows.Forms.ComboBox
+    Friend WithEvents Patch_CheckBox_enabled As System.Windows.Forms.CheckBox
+    Friend WithEvents DeviceSettings_Tab As System.Windows.Forms.TabPage
+    Friend WithEvents Cue_GroupBox_PatchSelect As System.Windows.Forms.GroupBox
+    Friend WithEvents Device_GroupBox_PC As System.Windows.Forms.GroupBox
+    Friend WithEvents Decive_Label_PCName As System.Windows.Forms.Label
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents Device_GroupBox_VMEdit As System.Windows.Forms.GroupBox
+    Friend WithEvents ComboBox1 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents MaskedTextBox1 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Pedal_Patch_GroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Pedal_Patch_ComboBox_Event As System.Windows.Forms.ComboBox
+    Friend WithEvents Pedal_Patch_ComboBox_Type As System.Windows.Forms.ComboBox
+    Friend WithEvents Pedal_Patch_ComboBox_BS As System.Windows.Forms.ComboBox
+    Friend WithEvents Pedal_Patch_Numeric_MaxValue As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Pedal_Patch_ListBox As System.Windows.Forms.ListBox
+    Friend WithEvents CheckBox3 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+End Class
