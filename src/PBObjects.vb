@@ -1,4 +1,4 @@
-Module PBObjects
+Public Module PBObjects
     Private BS_Magic_Num1 = HexToDec("50")
     Private BS_Magic_Num2 = HexToDec("09")
     Public BS_Current_Version = 22
