@@ -88,7 +88,7 @@ Partial Public Class Form1
         Cue_Combo_PatchSelect.Items.Clear()
 
         For i = 0 To 127
-            Cue_Combo_PatchSelect.Items.Add(i + 1 & ": " & BS_Master.patch(i).name)
+            Cue_Combo_PatchSelect.Items.Add(i & ": " & BS_Master.patch(i).name)
         Next
 
         Master_NameBox.Text = BS_Master.name
@@ -120,7 +120,7 @@ Partial Public Class Form1
         Pedal_Button_Click(Pedal_Button1, New EventArgs)
         update_master_selection()
 
-        update_cue_listbox_display()
+        update_cuelist_selection()
         ' The switch counts are loaded before update_footswitch_display runs, so the first redraw
         ' shows the saved numbers of static and banked switches.
         Foot_Numeric_NumBanked.Value = My.Settings.Num_Banked_FootSwitches
@@ -135,9 +135,8 @@ Partial Public Class Form1
         Next
 
         If My.Settings.FootSwitch_Positions = "" Then
-            ' Arrays are reference types, so after this both names point to one array, and a later
-            ' write to Foot_Locations also changes Foot_Default_Locations.
-            Foot_Locations = Foot_Default_Locations
+            ' A copy, so that moving a button leaves its default position in Foot_Default_Locations.
+            Foot_Locations = Foot_Default_Locations.Clone()
         Else
             ' The setting holds tab-separated "X,Y" pairs in Foot_buttons order, such as "12,40"
             ' then a tab then "60,40". Fewer than 32 pairs or a pair without a comma throws an

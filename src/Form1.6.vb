@@ -55,11 +55,13 @@ Partial Public Class Form1
     End Sub
    
     Public Sub update_patch_BS_comboBox()
-        ' The item at index currentDeviceNum is relabelled in place, with a 1-based label. Each
-        ' combo must already have an item at that index.
-        Patch_ComboBox_BS.Items(currentDeviceNum) = CStr(currentDeviceNum + 1) & ": " & BS_Device(currentDeviceNum).name
-        Pedal_Patch_ComboBox_BS.Items(currentDeviceNum) = CStr(currentDeviceNum + 1) & ": " & BS_Device(currentDeviceNum).name
-        Foot_ComboBox_BS.Items(currentDeviceNum) = CStr(currentDeviceNum + 1) & ": " & BS_Device(currentDeviceNum).name
+        ' The items of all 7 devices are relabelled in place, with 1-based labels. Each combo
+        ' must already have an item at each index.
+        For i = 0 To 6
+            Patch_ComboBox_BS.Items(i) = CStr(i + 1) & ": " & BS_Device(i).name
+            Pedal_Patch_ComboBox_BS.Items(i) = CStr(i + 1) & ": " & BS_Device(i).name
+            Foot_ComboBox_BS.Items(i) = CStr(i + 1) & ": " & BS_Device(i).name
+        Next
     End Sub
     Public Sub update_BS_combox_forMaster()
         ' Slot 7 of the footswitch bankstick combo holds the master and is labelled 0. Devices use
@@ -100,7 +102,7 @@ Partial Public Class Form1
             BS_Master.populate_bankstick_from_file(strFileName)
             update_master_list_display()
             update_cue_comboBox()
-            update_cue_listbox_display()
+            update_cuelist_selection()
             update_cuelist_listbox_display()
             update_master_selection()
             ' After loading, the footswitch and pedal views go back to their first buttons so they
@@ -115,6 +117,7 @@ Partial Public Class Form1
         ' Channels are stored 0-based and shown 1-based, so stored 0 shows as channel 1 and stored
         ' 15 shows as 16.
         Master_ChannelBox.Value = BS_Master.channel + 1
+        update_BS_combox_forMaster()
         Dim list_index As Integer
         For list_index = 0 To 127
             ' This assigns into existing slots, so both list boxes must already hold 128 items.
@@ -149,7 +152,7 @@ Partial Public Class Form1
 
 #Region "device buttons and value map"
 #Region "device buttons"
-    Private Sub Device_Button_Click(ByVal sender As Button, ByVal e As System.EventArgs)
+    Private Sub Device_Button_Click(ByVal sender As Button, ByVal e As System.EventArgs) Handles Device_Button1.Click, Device_Button2.Click, Device_Button3.Click, Device_Button4.Click, Device_Button5.Click, Device_Button6.Click, Device_Button7.Click
         ' The button's Tag holds the device index used for every BS_Device lookup.
         currentDeviceNum = sender.Tag
         Device_Button1.BackColor = Button_BackColor
@@ -183,7 +186,7 @@ Partial Public Class Form1
 #End Region
 
 #Region "maps"
-    Private Sub Map_Button_Click(ByVal sender As Button, ByVal e As System.EventArgs)
+    Private Sub Map_Button_Click(ByVal sender As Button, ByVal e As System.EventArgs) Handles Map_Button1.Click, Map_Button2.Click, Map_Button3.Click, Map_Button4.Click, Map_Button5.Click, Map_Button6.Click, Map_Button7.Click, Map_Button8.Click, Map_Button9.Click, Map_Button10.Click
         currentMapNum = sender.Tag
         Map_Button1.BackColor = Button_BackColor
         Map_Button2.BackColor = Button_BackColor
@@ -208,12 +211,12 @@ Partial Public Class Form1
         Next
         Device_ListBox_VM.SelectedIndex = 0
     End Sub
-    Private Sub Device_ListBox_VM_SelectedIndexChanged(ByVal sender As ListBox, ByVal e As System.EventArgs)
+    Private Sub Device_ListBox_VM_SelectedIndexChanged(ByVal sender As ListBox, ByVal e As System.EventArgs) Handles Device_ListBox_VM.SelectedIndexChanged
 
         If sender.SelectedIndex < 0 Then sender.SelectedIndex = 0
-        Device_Box_VM_Name.Text = BS_Device(currentDeviceNum).value_map(currentMapNum).value_name(sender.SelectedIndex).name
-        Device_Box_VMValue.Text = BS_Device(currentDeviceNum).value_map(currentMapNum).value_name(sender.SelectedIndex).value
         currentMapStep = sender.SelectedIndex
+        Device_Box_VM_Name.Text = BS_Device(currentDeviceNum).value_map(currentMapNum).value_name(sender.SelectedIndex).name
+        Device_Box_VMValue.Value = BS_Device(currentDeviceNum).value_map(currentMapNum).value_name(sender.SelectedIndex).value
 
     End Sub
 #End Region
@@ -312,7 +315,7 @@ Partial Public Class Form1
         Device_ListBox_PC.Items(currentProgramChange) = CStr(currentProgramChange) & ": " & BS_Device(currentDeviceNum).prog_change(currentProgramChange).name
         update_pedal_event_combobox()
         update_master_event_combobox()
-        If Foot_ComboBox_BS.SelectedIndex < 6 Then update_footswitch_event_combobox()
+        If Foot_ComboBox_BS.SelectedIndex < 7 Then update_footswitch_event_combobox()
     End Sub
     Private Sub Device_Box_CC_Name_Keyup(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Device_Box_CC_Name.KeyUp, Device_Combo_Handler.DropDownClosed
         BS_Device(currentDeviceNum).cc_change(currentControlChange).name = Device_Box_CC_Name.Text
@@ -321,22 +324,26 @@ Partial Public Class Form1
         Device_ListBox_CC.Items(currentControlChange) = CStr(currentControlChange) & ": " & BS_Device(currentDeviceNum).cc_change(currentControlChange).name
         update_pedal_event_combobox()
         update_master_event_combobox()
-        If Foot_ComboBox_BS.SelectedIndex < 6 Then update_footswitch_event_combobox()
+        If Foot_ComboBox_BS.SelectedIndex < 7 Then update_footswitch_event_combobox()
     End Sub
-    Private Sub Device_Box_VM_numentries_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Device_Box_VM_numentries.KeyUp, Device_Box_VM_numentries.Click
+    Private Sub Device_Box_VM_numentries_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Device_Box_VM_numentries.KeyUp, Device_Box_VM_numentries.Click, Device_Box_VM_numentries.ValueChanged
+        If BS_Device(currentDeviceNum) Is Nothing Then Exit Sub
         BS_Device(currentDeviceNum).value_map(currentMapNum).num_entries = Convert.ToByte(Device_Box_VM_numentries.Value)
     End Sub
-    Private Sub Device_Box_VM_Name_keyup(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Device_Box_VM_Name.KeyUp, Device_Box_VMValue.KeyUp, Device_Box_VMValue.Click
+    Private Sub Device_Box_VM_Name_keyup(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Device_Box_VM_Name.KeyUp, Device_Box_VMValue.KeyUp, Device_Box_VMValue.Click, Device_Box_VMValue.ValueChanged
         ' A key or click in either box writes both the name and the value for the current map
-        ' step.
+        ' step. A value that the code shows for the selected row is already stored.
+        If sender Is Device_Box_VMValue AndAlso sender.Value = BS_Device(currentDeviceNum).value_map(currentMapNum).value_name(currentMapStep).value Then Exit Sub
         BS_Device(currentDeviceNum).value_map(currentMapNum).value_name(currentMapStep).name = Device_Box_VM_Name.Text
         BS_Device(currentDeviceNum).value_map(currentMapNum).value_name(currentMapStep).value = Convert.ToByte(Device_Box_VMValue.Value)
         Device_ListBox_VM.Items(currentMapStep) = CStr(currentMapStep) & ": " & BS_Device(currentDeviceNum).value_map(currentMapNum).value_name(currentMapStep).name
     End Sub
-    Private Sub Patch_ComboBox_entry_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Patch_ComboBox_entry.DropDownClosed, Patch_Numeric_high.Click, Patch_Numeric_high.KeyUp, Patch_CheckBox_enabled.Click
+    Private Sub Patch_ComboBox_entry_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Patch_ComboBox_entry.DropDownClosed, Patch_Numeric_high.Click, Patch_Numeric_high.KeyUp, Patch_CheckBox_enabled.Click, Patch_Numeric_high.ValueChanged
+        If sender Is Patch_Numeric_high AndAlso sender.Value = BS_Master.patch(currentPatch).patch_action(currentPatchStep).value Then Exit Sub
         save_patchStep()
     End Sub
-    Private Sub Device_TextBox_Title_keyup(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Device_TextBox_Title.KeyUp, Device_Box_Channel.Click, Device_Box_Channel.KeyUp
+    Private Sub Device_TextBox_Title_keyup(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Device_TextBox_Title.KeyUp, Device_Box_Channel.Click, Device_Box_Channel.KeyUp, Device_Box_Channel.ValueChanged
+        If sender Is Device_Box_Channel AndAlso (BS_Device(currentDeviceNum) Is Nothing OrElse sender.Value = BS_Device(currentDeviceNum).channel + 1) Then Exit Sub
         BS_Device(currentDeviceNum).name = Device_TextBox_Title.Text
         BS_Device(currentDeviceNum).channel = Convert.ToByte(Device_Box_Channel.Value - 1)
         update_patch_BS_comboBox()
@@ -349,7 +356,9 @@ Partial Public Class Form1
         update_cue_comboBox()
         update_footswitch_event_combobox()
     End Sub
-    Private Sub Master_NameBox_keyup(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Master_NameBox.KeyUp, Master_ChannelBox.KeyUp, Master_ChannelBox.Click
+    Private Sub Master_NameBox_keyup(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Master_NameBox.KeyUp, Master_ChannelBox.KeyUp, Master_ChannelBox.Click, Master_ChannelBox.ValueChanged
+        ' The designer's value comes before any data, and the value shown for the data is already stored.
+        If sender Is Master_ChannelBox AndAlso (BS_Master Is Nothing OrElse sender.Value = BS_Master.channel + 1) Then Exit Sub
         BS_Master.name = Master_NameBox.Text
         ' The box value must be at least 1. A value of 0 gives -1, which Convert.ToByte rejects
         ' with an OverflowException.
@@ -360,7 +369,10 @@ Partial Public Class Form1
     ''' This is the inverse of the relay display in update_master_selection. The box Tag is the
     ''' relay index 0 to 7, and Unchecked clears both flags.
     ''' </summary>
-    Private Sub Relay_CheckBox_Clicked(ByVal relay_box As CheckBox, ByVal e As System.EventArgs)
+    Private Sub Relay_CheckBox_Clicked(ByVal relay_box As CheckBox, ByVal e As System.EventArgs) Handles Relay_CheckBox1.Click, Relay_CheckBox2.Click, Relay_CheckBox3.Click, Relay_CheckBox4.Click, Relay_CheckBox5.Click, Relay_CheckBox6.Click, Relay_CheckBox7.Click, Relay_CheckBox8.Click
+        ' Mono cycles a three-state box the other way round, so the state after the stored one is set
+        ' here: Unchecked, Checked, Indeterminate, then Unchecked again.
+        relay_box.CheckState = If(BS_Master.patch(currentPatch).relay_enabled(relay_box.Tag) = 0, CheckState.Checked, If(BS_Master.patch(currentPatch).relay_action(relay_box.Tag) = 1, CheckState.Indeterminate, CheckState.Unchecked))
         If relay_box.CheckState = CheckState.Unchecked Then
             BS_Master.patch(currentPatch).relay_action(relay_box.Tag) = 0
             BS_Master.patch(currentPatch).relay_enabled(relay_box.Tag) = 0
@@ -408,7 +420,7 @@ Partial Public Class Form1
         Pedal_Stati_CheckBox.Checked = BS_Master.pedal(currentPedal).fixed
 
     End Sub
-    Private Sub Pedal_Button_mousedown(ByVal sender As Button, ByVal e As System.EventArgs)
+    Private Sub Pedal_Button_mousedown(ByVal sender As Button, ByVal e As System.EventArgs) Handles Pedal_Button1.MouseDown, Pedal_Button2.MouseDown, Pedal_Button3.MouseDown, Pedal_Button4.MouseDown, Pedal_Button5.MouseDown, Pedal_Button6.MouseDown, Pedal_Button7.MouseDown, Pedal_Button8.MouseDown
         currentPedal = sender.Tag
         Pedal_Button_Click(sender, New System.EventArgs)
         ' The pedal record itself is the drag payload. The pedal is selected first so the view

@@ -7,7 +7,7 @@ Partial Public Class Form1
 
 #Region "Pedal Tab"
 
-    Private Sub Pedal_Button_dragenter(ByVal sender As Button, ByVal e As DragEventArgs)
+    Private Sub Pedal_Button_dragenter(ByVal sender As Button, ByVal e As DragEventArgs) Handles Pedal_Button1.DragEnter, Pedal_Button2.DragEnter, Pedal_Button3.DragEnter, Pedal_Button4.DragEnter, Pedal_Button5.DragEnter, Pedal_Button6.DragEnter, Pedal_Button7.DragEnter, Pedal_Button8.DragEnter
         ' Only pedal data is accepted. The highlight moves to the hovered button alone, and any
         ' other payload is refused.
         If e.Data.GetDataPresent(GetType(PBObjects.AIN_pedal)) Then
@@ -26,11 +26,13 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub Pedal_Button_dragleave(ByVal sender As Button, ByVal e As DragEventArgs)
-
+    Private Sub Pedal_Button_dragleave(ByVal sender As Button, ByVal e As EventArgs) Handles Pedal_Button1.DragLeave, Pedal_Button2.DragLeave, Pedal_Button3.DragLeave, Pedal_Button4.DragLeave, Pedal_Button5.DragLeave, Pedal_Button6.DragLeave, Pedal_Button7.DragLeave, Pedal_Button8.DragLeave
+        ' The highlight goes back from the left button to the selected pedal.
+        sender.BackColor = Button_BackColor
+        sender.Parent.Controls("Pedal_Button" & (currentPedal + 1)).BackColor = Button_ActiveColor
     End Sub
 
-    Private Sub Pedal_Button_dragdrop(ByVal sender As Button, ByVal e As DragEventArgs)
+    Private Sub Pedal_Button_dragdrop(ByVal sender As Button, ByVal e As DragEventArgs) Handles Pedal_Button1.DragDrop, Pedal_Button2.DragDrop, Pedal_Button3.DragDrop, Pedal_Button4.DragDrop, Pedal_Button5.DragDrop, Pedal_Button6.DragDrop, Pedal_Button7.DragDrop, Pedal_Button8.DragDrop
         ' A drop onto the pedal already selected changes nothing, and the UI is not refreshed.
         If currentPedal = sender.Tag Then Exit Sub
         Dim msg = "Swap Pedals " & CStr(currentPedal + 1) & " and Pedal " & (sender.Tag + 1) & "?"
@@ -159,8 +161,8 @@ Partial Public Class Form1
             End Select
         Next
         'set the max bank value
-        max_bank = 128 / My.Settings.Num_Banked_FootSwitches - 1
-        If max_bank * My.Settings.Num_Banked_FootSwitches < 127 Then
+        max_bank = 128 \ My.Settings.Num_Banked_FootSwitches - 1
+        If (max_bank + 1) * My.Settings.Num_Banked_FootSwitches < 128 Then
             max_bank += 1
         End If
         Foot_Numeric_BankSelect.Maximum = max_bank
@@ -172,10 +174,12 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' This handles KeyUp and Click on both boxes, so both counts are written back and the display
-    ''' is rebuilt on every key release or click.
+    ''' This handles KeyUp, Click and ValueChanged on both boxes, so both counts are written back and
+    ''' the display is rebuilt on every change. A count that is already the setting, as the start
+    ''' shows it, changes nothing.
     ''' </summary>
-    Private Sub Foot_Numeric_NumStatic_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Foot_Numeric_NumStatic.KeyUp, Foot_Numeric_NumStatic.Click, Foot_Numeric_NumBanked.KeyUp, Foot_Numeric_NumBanked.Click
+    Private Sub Foot_Numeric_NumStatic_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Foot_Numeric_NumStatic.KeyUp, Foot_Numeric_NumStatic.Click, Foot_Numeric_NumBanked.KeyUp, Foot_Numeric_NumBanked.Click, Foot_Numeric_NumStatic.ValueChanged, Foot_Numeric_NumBanked.ValueChanged
+        If BS_Master Is Nothing OrElse sender.Value = If(sender Is Foot_Numeric_NumStatic, My.Settings.Num_Static_FootSwitches, My.Settings.Num_Banked_FootSwitches) Then Exit Sub
         My.Settings.Num_Banked_FootSwitches = Convert.ToInt32(Foot_Numeric_NumBanked.Value)
         My.Settings.Num_Static_FootSwitches = Foot_Numeric_NumStatic.Value
         update_footswitch_display()

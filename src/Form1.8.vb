@@ -51,8 +51,11 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Pedal_Patch_generic_saver(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Pedal_Patch_Numeric_MaxValue.Click, _
-    Pedal_Patch_Numeric_MaxValue.KeyUp, Pedal_Patch_Numeric_MinValue.Click, Pedal_Patch_Numeric_MinValue.KeyUp, Pedal_Patch_ComboBox_Event.DropDownClosed
-
+    Pedal_Patch_Numeric_MaxValue.KeyUp, Pedal_Patch_Numeric_MinValue.Click, Pedal_Patch_Numeric_MinValue.KeyUp, Pedal_Patch_ComboBox_Event.DropDownClosed, _
+    Pedal_Patch_Numeric_MaxValue.ValueChanged, Pedal_Patch_Numeric_MinValue.ValueChanged
+        ' A box's value that the code shows for the selected row is already stored.
+        If sender Is Pedal_Patch_Numeric_MaxValue AndAlso sender.Value = BS_Master.pedal(currentPedal).midi_setting(currentPedalPatch).high_value Then Exit Sub
+        If sender Is Pedal_Patch_Numeric_MinValue AndAlso sender.Value = BS_Master.pedal(currentPedal).midi_setting(currentPedalPatch).low_value Then Exit Sub
         save_pedal_patch()
 
     End Sub
@@ -68,7 +71,11 @@ Partial Public Class Form1
 
     End Sub
     Private Sub Foot_generic_saver(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Foot_Numeric_OnValue.Click, _
-    Foot_Numeric_OnValue.KeyUp, Foot_Numeric_OffValue.Click, Foot_Numeric_OffValue.KeyUp, Foot_ComboBox_Event.DropDownClosed, Foot_ComboBox_Action.DropDownClosed
+    Foot_Numeric_OnValue.KeyUp, Foot_Numeric_OffValue.Click, Foot_Numeric_OffValue.KeyUp, Foot_ComboBox_Event.DropDownClosed, Foot_ComboBox_Action.DropDownClosed, _
+    Foot_Numeric_OnValue.ValueChanged, Foot_Numeric_OffValue.ValueChanged
+        ' A box's value that the code shows for the selected footswitch is already stored.
+        If sender Is Foot_Numeric_OnValue AndAlso sender.Value = BS_Master.footswitch(currentFootSwitch).high_value Then Exit Sub
+        If sender Is Foot_Numeric_OffValue AndAlso sender.Value = BS_Master.footswitch(currentFootSwitch).low_value Then Exit Sub
         save_foot_patch()
     End Sub
 
@@ -217,7 +224,7 @@ Partial Public Class Form1
                 If ComparingFootswitch > 143 Then
                     Exit Sub
                 End If
-                BS_Master.footswitch(ComparingFootswitch) = NewFootswitch
+                BS_Master.footswitch(ComparingFootswitch) = NewFootswitch.toDIN
             Next
         End If
 
@@ -242,7 +249,7 @@ Partial Public Class Form1
 
         BS_Master.footswitch(currentFootSwitch) = Copied_MIDI_Settings.toDIN
 
-        If currentFootSwitch < 15 Then
+        If currentFootSwitch < 16 Then
             'currently selected is a static button
             Foot_Static_Button_Click(currentPHYSICALfootSwitch, New System.EventArgs)
         Else
@@ -313,7 +320,7 @@ Partial Public Class Form1
         Exit Sub
     End Sub
 
-    Private Sub Blank_CheckedChanged(ByVal sender As System.Windows.Forms.CheckBox, ByVal e As System.EventArgs)
+    Private Sub Blank_CheckedChanged(ByVal sender As System.Windows.Forms.CheckBox, ByVal e As System.EventArgs) Handles CheckBox1.Click, CheckBox2.Click
         sender.Checked = True
         sender.CheckState = sender.Tag
         Exit Sub
@@ -345,7 +352,7 @@ Partial Public Class Form1
         ' selects entry 0.
         If dyn_to_stat = 6 Then
             For i = 0 To 127
-                BS_Master.pedal(currentPedal).midi_setting(i) = BS_Master.pedal(currentPedal).midi_setting(0)
+                BS_Master.pedal(currentPedal).midi_setting(i) = BS_Master.pedal(currentPedal).midi_setting(0).toAIN
             Next
             Pedal_Patch_ListBox.SelectedIndex = 0
         End If
@@ -614,7 +621,7 @@ Partial Public Class Form1
             update_master_list_display()
 
             update_cue_comboBox()
-            update_cue_listbox_display()
+            update_cuelist_selection()
             update_cuelist_listbox_display()
             update_master_selection()
             Foot_Static_Button_Click(Foot_Static_Button1, New System.EventArgs)

@@ -166,7 +166,7 @@ Partial Public Class Form1
         ' therefore match entry numbering.
         Foot_ComboBox_Event.SelectedIndex = BS_Master.footswitch(currentFootSwitch).entry
         update_pedal_event_combobox()
-        Pedal_Patch_ListBox.SelectedIndex = BS_Master.pedal(currentPedal).midi_setting(currentPedalPatch).entry
+        Pedal_Patch_ComboBox_Event.SelectedIndex = BS_Master.pedal(currentPedal).midi_setting(currentPedalPatch).entry
         update_master_event_combobox()
         Patch_ComboBox_entry.SelectedIndex = BS_Master.patch(currentPatch).patch_action(currentPatchStep).event_entry
 
@@ -317,7 +317,7 @@ Partial Public Class Form1
         update_footswitch_event_combobox()
         Foot_ComboBox_Event.SelectedIndex = BS_Master.footswitch(currentFootSwitch).entry
         update_pedal_event_combobox()
-        Pedal_Patch_ListBox.SelectedIndex = BS_Master.pedal(currentPedal).midi_setting(currentPedalPatch).entry
+        Pedal_Patch_ComboBox_Event.SelectedIndex = BS_Master.pedal(currentPedal).midi_setting(currentPedalPatch).entry
         update_master_event_combobox()
         Patch_ComboBox_entry.SelectedIndex = BS_Master.patch(currentPatch).patch_action(currentPatchStep).event_entry
     End Sub
@@ -347,7 +347,6 @@ Partial Public Class Form1
         End If
 
         ' Re-invoking the matching map button rebuilds the value-map list from the swapped data.
-        ' Only maps 0 to 7 have a button. For any other currentMapNum the list is not rebuilt.
         If currentMapNum = 0 Then
             Map_Button_Click(Map_Button1, New EventArgs)
         ElseIf currentMapNum = 1 Then
@@ -364,6 +363,10 @@ Partial Public Class Form1
             Map_Button_Click(Map_Button7, New EventArgs)
         ElseIf currentMapNum = 7 Then
             Map_Button_Click(Map_Button8, New EventArgs)
+        ElseIf currentMapNum = 8 Then
+            Map_Button_Click(Map_Button9, New EventArgs)
+        ElseIf currentMapNum = 9 Then
+            Map_Button_Click(Map_Button10, New EventArgs)
         End If
         ' The selection is applied again after the rebuild, because Map_Button_Click runs between
         ' the first selection and here.

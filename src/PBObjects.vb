@@ -230,6 +230,11 @@ Public Module PBObjects
                     current_state.Current_State = readState.Read_CheckSum
                 End If
             Next
+            ' No block follows the last one, so its 2-byte tail, the first 3 bytes still in
+            ' data_buffer, is unpacked here: 21 bits, of which the top 16 are the data.
+            Dim tail As Integer = ((CInt(data_buffer(0)) << 14) Or (CInt(data_buffer(1)) << 7) Or data_buffer(2)) >> 5
+            temp.write(HexToDec("7FFE"), tail >> 8)
+            temp.write(HexToDec("7FFF"), tail And HexToDec("FF"))
             Return temp
 
         End Function
@@ -375,11 +380,12 @@ Public Module PBObjects
             Return temp
         End Function
         ''' <summary>
-        ''' The given array replaces the current one without being copied, so the image length
-        ''' becomes the file's length. A read past its end throws.
+        ''' The image takes its own copy of the given bytes, cut or padded with zeros to the
+        ''' 32768-byte image and its spare element.
         ''' </summary>
         Sub populate_from_byte_array(ByVal Byte_Array() As Byte)
             data = Byte_Array
+            ReDim Preserve data(HexToDec("8000"))
         End Sub
     End Class
     ''' <summary>
@@ -402,7 +408,7 @@ Public Module PBObjects
         Public value As Byte
 
         Function toPatchAction() As patch_action_row Implements MIDI_Settings_Row.toPatchAction
-            Return Me
+            Return MemberwiseClone()
         End Function
         ''' <summary>
         ''' low_value becomes 0 because a patch action holds a single value.
@@ -487,7 +493,7 @@ Public Module PBObjects
         End Sub
 
         Function toDIN() As DIN_row Implements MIDI_Settings_Row.toDIN
-            Return Me
+            Return MemberwiseClone()
         End Function
         Function toAIN() As AIN_Row Implements MIDI_Settings_Row.toAIN
             Dim temp As New AIN_Row
@@ -522,7 +528,7 @@ Public Module PBObjects
         Public event_type As Byte
 
         Function toAIN() As AIN_Row Implements MIDI_Settings_Row.toAIN
-            Return Me
+            Return MemberwiseClone()
         End Function
         Function toDIN() As DIN_row Implements MIDI_Settings_Row.toDIN
             Dim temp As New DIN_row(0, 0)
@@ -733,10 +739,10 @@ Public Module PBObjects
                 Next
                 For temp8 = 0 To 31
                     ' Action byte +3 holds the enabled flag in bit 7, the event type in bits 4-6
-                    ' and the bankstick in the low bits. Byte +1 is not read.
+                    ' and the bankstick plus one in the low bits. Byte +1 is not read.
                     temp2 = bs.read(HexToDec("0020") + (HexToDec("92") * temp) + 16 + (temp8 * 4) + 3)
                     patch(temp).patch_action(temp8).enabled = (temp2 And HexToDec("80")) >> 7
-                    patch(temp).patch_action(temp8).bankstick = (temp2 And (HexToDec("07") - 1))
+                    patch(temp).patch_action(temp8).bankstick = (temp2 And HexToDec("07")) - 1
                     patch(temp).patch_action(temp8).event_type = (temp2 And (HexToDec("70"))) >> 4
                     patch(temp).patch_action(temp8).event_entry = bs.read(HexToDec("0020") + (HexToDec("92") * temp) + 16 + (temp8 * 4) + 0)
                     patch(temp).patch_action(temp8).value = bs.read(HexToDec("0020") + (HexToDec("92") * temp) + 16 + (temp8 * 4) + 2)
@@ -780,7 +786,7 @@ Public Module PBObjects
                     pedal(temp3).midi_setting(temp4).low_value = bs.read(HexToDec("7000") + temp3 * HexToDec("200") + temp4 * 4 + 1)
                     pedal(temp3).midi_setting(temp4).high_value = bs.read(HexToDec("7000") + temp3 * HexToDec("200") + temp4 * 4 + 2)
                     temp2 = bs.read(HexToDec("7000") + temp3 * HexToDec("200") + temp4 * 4 + 3)
-                    pedal(temp3).midi_setting(temp4).bankstick = temp2 And HexToDec("07") - 1
+                    pedal(temp3).midi_setting(temp4).bankstick = (temp2 And HexToDec("07")) - 1
                     pedal(temp3).midi_setting(temp4).event_type = (temp2 And HexToDec("70")) >> 4
                 Next
                 pedal(temp3).fixed = bs.read(HexToDec("6ff0") + temp3)
@@ -889,8 +895,6 @@ Public Module PBObjects
                     ' bits.
                     temp3 = pedal(temp9).midi_setting(temp4).event_type << 4
                     temp3 = temp3 Or pedal(temp9).midi_setting(temp4).bankstick + 1
-                    pedal(temp9).midi_setting(temp4).bankstick = (footswitch(temp4).bankstick = temp3) And HexToDec("07")
-                    pedal(temp9).midi_setting(temp4).event_type = (temp3 And HexToDec("70")) >> 4
                     bankstick_file.write(HexToDec("7000") + temp9 * HexToDec("200") + temp4 * 4 + 3, temp3)
                 Next
                 bankstick_file.write(HexToDec("6ff0") + temp9, CByte(pedal(temp9).fixed))
@@ -1022,6 +1026,7 @@ Public Module PBObjects
                 'CONTINUE
             Else
                 error_call("ERROR: Magic nums don't match")
+                Exit Sub
             End If
 
             temp = bankstick_file.read(HexToDec("0003"))
@@ -1034,9 +1039,11 @@ Public Module PBObjects
                         fill_variables_from_bankstick_v22(bankstick_file)
                     Case Else
                         error_call("ERROR: Can not load from version " + CStr(temp4))
+                        Exit Sub
                 End Select
             Else
                 error_call("Wrong type: Trying to load Master file")
+                Exit Sub
             End If
         End Sub
         ''' <summary>

@@ -16,10 +16,13 @@ Public Class FormDriver
     Private WithEvents timer As New Timer With {.Interval = 50}
     Private Const Hidden = BindingFlags.NonPublic Or BindingFlags.Instance
 
+    ''' <summary>Starts as the program does, with the settings as they were last saved.</summary>
     Public Sub New()
+        WindowsApplication1.My.MySettings.Default.Reload()
         Form = New Form1()
         Form.Show()
         Application.DoEvents()
+        timer.Start()
     End Sub
 
     Public ReadOnly Property Master As WindowsApplication1.PBObjects.Master_BS_Data
@@ -33,31 +36,35 @@ Public Class FormDriver
         control.GetType().GetMethod("On" & name, Hidden).Invoke(control, New Object() {If(args, EventArgs.Empty)})
     End Sub
 
-    ''' <summary>Answers the next dialogs in turn: a message box with the button of that text, a file dialog with that file name.</summary>
+    ''' <summary>
+    ''' Answers the next dialogs in turn: a message box with the button of that text, a file dialog
+    ''' with that file name. A dialog with no answer left is closed with its first or cancel button.
+    ''' </summary>
     Public Sub Answer(ByVal ParamArray replies() As String)
         For Each reply In replies
             answers.Enqueue(reply)
         Next
-        timer.Start()
     End Sub
 
     Private Sub timer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles timer.Tick
         For Each box As Form In New ArrayList(Application.OpenForms)
             If box.GetType().Name = "MessageBoxForm" Then
                 Messages.Add(box.GetType().GetField("msgbox_text", Hidden).GetValue(box))
-                For Each button As Button In box.GetType().GetField("buttons", Hidden).GetValue(box)
-                    If button IsNot Nothing AndAlso button.Text = answers.Peek() Then answers.Dequeue() : button.PerformClick() : Exit For
-                Next
+                Dim buttons() As Button = box.GetType().GetField("buttons", Hidden).GetValue(box)
+                Dim reply = If(answers.Count > 0, answers.Dequeue(), buttons(0).Text)
+                buttons.First(Function(button) button IsNot Nothing AndAlso button.Text = reply).PerformClick()
             End If
         Next
         For Each dialog As FileDialog In {Form.OpenFileDialog1, Form.OpenFileDialog2, Form.SaveFileDialog1, Form.SaveFileDialog2}
             Dim shown As Form = GetType(FileDialog).GetField("form", Hidden).GetValue(dialog)
-            If shown IsNot Nothing AndAlso shown.Visible Then
+            If shown Is Nothing OrElse Not shown.Visible Then Continue For
+            If answers.Count = 0 Then
+                CType(GetType(FileDialog).GetField("cancelButton", Hidden).GetValue(dialog), Button).PerformClick()
+            Else
                 CType(GetType(FileDialog).GetField("fileNameComboBox", Hidden).GetValue(dialog), ComboBox).Text = answers.Dequeue()
                 CType(GetType(FileDialog).GetField("openSaveButton", Hidden).GetValue(dialog), Button).PerformClick()
             End If
         Next
-        If answers.Count = 0 Then timer.Stop()
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
