@@ -130,7 +130,8 @@ Partial Public Class Form1
 #Region "Device program and cc changes"
     Private Sub Device_ListBox_PC_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Device_ListBox_PC.SelectedIndexChanged
         ' An empty selection reads as -1, so it falls back to entry 0 to keep the prog_change
-        ' index valid.
+        ' index valid. A list emptied for a refill has no entry 0, and the refill selects again.
+        If Device_ListBox_PC.Items.Count = 0 Then Exit Sub
         If Device_ListBox_PC.SelectedIndex < 0 Then Device_ListBox_PC.SelectedIndex = 0
 
         Device_Box_PC_Name.Text = BS_Device(currentDeviceNum).prog_change(Device_ListBox_PC.SelectedIndex).name
@@ -138,6 +139,7 @@ Partial Public Class Form1
         currentProgramChange = Device_ListBox_PC.SelectedIndex
     End Sub
     Private Sub Device_ListBox_CC_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Device_ListBox_CC.SelectedIndexChanged
+        If Device_ListBox_CC.Items.Count = 0 Then Exit Sub
         If Device_ListBox_CC.SelectedIndex < 0 Then Device_ListBox_CC.SelectedIndex = 0
 
         Device_Box_CC_Name.Text = BS_Device(currentDeviceNum).cc_change(Device_ListBox_CC.SelectedIndex).name
@@ -213,6 +215,7 @@ Partial Public Class Form1
     End Sub
     Private Sub Device_ListBox_VM_SelectedIndexChanged(ByVal sender As ListBox, ByVal e As System.EventArgs) Handles Device_ListBox_VM.SelectedIndexChanged
 
+        If sender.Items.Count = 0 Then Exit Sub
         If sender.SelectedIndex < 0 Then sender.SelectedIndex = 0
         currentMapStep = sender.SelectedIndex
         Device_Box_VM_Name.Text = BS_Device(currentDeviceNum).value_map(currentMapNum).value_name(sender.SelectedIndex).name

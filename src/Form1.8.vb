@@ -610,9 +610,8 @@ Partial Public Class Form1
                         BS_Device(i) = New Device_BS_Data(i + 1)
                     End If
                 Next
-
-                inFile.Close()
             End If
+            inFile.Close()
 
             update_device_display()
             update_master_selection()

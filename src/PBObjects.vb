@@ -636,8 +636,8 @@ Public Module PBObjects
             Dim data(myLong - 1) As Byte
             If myLong > 0 Then
                 myData.Read(data, 0, myLong)
-                myData.Close()
             End If
+            myData.Close()
 
             ' The extension match is case-sensitive. Any other extension, ".RBS" included, leaves
             ' bankstick_file unchanged, and the checks below run on its old contents.
@@ -921,9 +921,10 @@ Public Module PBObjects
                 Else
                     ofile.Write(sysex_file.toByteArray, 0, sysex_file.toByteArray.Length - 1)
                 End If
-                ofile.Close()
             Catch
                 error_call("Unable to save file")
+            Finally
+                ofile.Close()
             End Try
 
         End Sub
@@ -1006,8 +1007,8 @@ Public Module PBObjects
             Dim data(myLong - 1) As Byte
             If myLong > 0 Then
                 myData.Read(data, 0, myLong)
-                myData.Close()
             End If
+            myData.Close()
 
             If (myFile.Extension = ".rbs") Then
                 bankstick_file.populate_from_byte_array(data)
@@ -1181,9 +1182,10 @@ Public Module PBObjects
                 Else
                     ofile.Write(sysex_file.toByteArray, 0, sysex_file.toByteArray.Length - 1)
                 End If
-                ofile.Close()
             Catch
                 error_call("Unable to save file")
+            Finally
+                ofile.Close()
             End Try
 
         End Sub

@@ -76,7 +76,7 @@ Public Class CueDeviceTests
             Assert.Equal(11, m.pedal(0).midi_setting(5).entry)
             Assert.Equal({5, 11}, {form.Pedal_Patch_ListBox.SelectedIndex, form.Pedal_Patch_ComboBox_Event.SelectedIndex})
             driver.Raise(form.Button_Progchange_Up, "Click")
-            Assert.Equal({1, 1}, {m.footswitch(0).entry, form.Foot_ComboBox_Event.SelectedIndex})
+            Assert.Equal({1, 1, 5}, {m.footswitch(0).entry, form.Foot_ComboBox_Event.SelectedIndex, form.Pedal_Patch_ListBox.SelectedIndex})
         End Using
     End Sub
 

@@ -109,6 +109,11 @@ Public Class FileTests
                 Assert.Equal("0: Rig1", after.Form.Foot_ComboBox_BS.Items(7).TrimEnd())
                 Assert.Equal("3: Lead", after.Form.ListBox_Patchs.Items(3).TrimEnd())
                 Assert.Equal("Opener", after.Form.Cuelist_TextBox_Name.Text.TrimEnd())
+                ' A loaded file saved again is the same file.
+                Dim again = TempFile(extension)
+                after.Answer(again)
+                after.Raise(after.Form.Master_Button_Save, "Click")
+                Assert.Equal(bytes, System.IO.File.ReadAllBytes(again))
             End Using
         Next
     End Sub
