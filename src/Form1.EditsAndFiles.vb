@@ -12,11 +12,11 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub update_pedal_event_combobox()
 
-        If Pedal_Patch_ComboBox_Type.SelectedIndex = 4 Then
+        If Pedal_Patch_ComboBox_Type.SelectedIndex = Event_type.STAT_PROGRAM Then
             For i = 0 To 127
                 Pedal_Patch_ComboBox_Event.Items(i) = i & ": " & BS_Device(Pedal_Patch_ComboBox_BS.SelectedIndex).prog_change(i).name
             Next
-        ElseIf Pedal_Patch_ComboBox_Type.SelectedIndex = 3 Then
+        ElseIf Pedal_Patch_ComboBox_Type.SelectedIndex = Event_type.STAT_CONTROL Then
             For i = 0 To 127
                 Pedal_Patch_ComboBox_Event.Items(i) = i & ": " & BS_Device(Pedal_Patch_ComboBox_BS.SelectedIndex).cc_change(i).name
             Next
@@ -82,7 +82,7 @@ Partial Public Class Form1
     Private Sub save_foot_patch()
         ' With bankstick 7 and type 7, only entries 0 to 9 are kept. Any higher entry is reset to
         ' 0 before it is stored.
-        If Foot_ComboBox_BS.SelectedIndex = 7 And Foot_ComboBox_Type.SelectedIndex = 7 And Foot_ComboBox_Event.SelectedIndex > 9 Then
+        If Foot_ComboBox_BS.SelectedIndex = 7 And Foot_ComboBox_Type.SelectedIndex = Event_type.STAT_SPECIAL And Foot_ComboBox_Event.SelectedIndex > 9 Then
             Foot_ComboBox_Event.SelectedIndex = 0
         End If
 
@@ -348,9 +348,8 @@ Partial Public Class Form1
     Private Sub Pedal_Button_DynToStatic_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Pedal_Button_DynToStatic.Click
         Dim dyn_to_stat As Byte
         dyn_to_stat = MsgBox("This will change all settings for this pedal to match setting 0", MsgBoxStyle.YesNo, "Are you sure?")
-        ' 6 is MsgBoxResult.Yes. Each of the 128 settings is set from setting 0, then the list
-        ' selects entry 0.
-        If dyn_to_stat = 6 Then
+        ' Each of the 128 settings is set from setting 0, then the list selects entry 0.
+        If dyn_to_stat = MsgBoxResult.Yes Then
             For i = 0 To 127
                 BS_Master.pedal(currentPedal).midi_setting(i) = BS_Master.pedal(currentPedal).midi_setting(0).toAIN
             Next
@@ -360,7 +359,7 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Swaps the selected patch with its neighbour. When the move-settings box is checked, only
-    ''' footswitches with bankstick 7 and event type 4 are renumbered, so that their entry keeps
+    ''' footswitches with bankstick 7 and event type STAT_PROGRAM are renumbered, so that their entry keeps
     ''' naming the same patch content after the swap.
     ''' </summary>
     Private Sub Patch_Button_Pup_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Patch_Button_Pup.Click, Patch_Button_Pdown.Click
@@ -375,7 +374,7 @@ Partial Public Class Form1
                     ' it, the second pass could not tell them apart from those just moved, and
                     ' both groups would end on the same number. For example, moving patch 5 up: 5
                     ' becomes 255, 4 becomes 5, then 255 becomes 4.
-                    If BS_Master.footswitch(i).bankstick = 7 And BS_Master.footswitch(i).event_type = 4 Then
+                    If BS_Master.footswitch(i).bankstick = 7 And BS_Master.footswitch(i).event_type = Event_type.STAT_PROGRAM Then
                         If BS_Master.footswitch(i).entry = currentPatch Then
                             BS_Master.footswitch(i).entry = 255
                         End If
@@ -384,7 +383,7 @@ Partial Public Class Form1
                 'need to do this twice - once to move the lower patch to the current patch number
                 'once to move the current patch to the one below it
                 For i = 0 To 143
-                    If BS_Master.footswitch(i).bankstick = 7 And BS_Master.footswitch(i).event_type = 4 Then
+                    If BS_Master.footswitch(i).bankstick = 7 And BS_Master.footswitch(i).event_type = Event_type.STAT_PROGRAM Then
                         If BS_Master.footswitch(i).entry = currentPatch - 1 Then
                             BS_Master.footswitch(i).entry = currentPatch
                         End If
@@ -392,7 +391,7 @@ Partial Public Class Form1
                 Next
                 'now need to convert the remaining 255 back to patch numbers
                 For i = 0 To 143
-                    If BS_Master.footswitch(i).bankstick = 7 And BS_Master.footswitch(i).event_type = 4 Then
+                    If BS_Master.footswitch(i).bankstick = 7 And BS_Master.footswitch(i).event_type = Event_type.STAT_PROGRAM Then
                         If BS_Master.footswitch(i).entry = 255 Then
                             BS_Master.footswitch(i).entry = currentPatch - 1
                         End If
@@ -423,7 +422,7 @@ Partial Public Class Form1
                 For i = 0 To 143
                     ' This is the same three-pass renumbering in the other direction. For example,
                     ' moving patch 5 down: 5 becomes 255, 6 becomes 5, then 255 becomes 6.
-                    If BS_Master.footswitch(i).bankstick = 7 And BS_Master.footswitch(i).event_type = 4 Then
+                    If BS_Master.footswitch(i).bankstick = 7 And BS_Master.footswitch(i).event_type = Event_type.STAT_PROGRAM Then
                         If BS_Master.footswitch(i).entry = currentPatch Then
                             BS_Master.footswitch(i).entry = 255
                         End If
@@ -433,7 +432,7 @@ Partial Public Class Form1
                 'need to do this twice - once to move the upper patch to the current patch number
                 'once to move the current patch to the one above it
                 For i = 0 To 143
-                    If BS_Master.footswitch(i).bankstick = 7 And BS_Master.footswitch(i).event_type = 4 Then
+                    If BS_Master.footswitch(i).bankstick = 7 And BS_Master.footswitch(i).event_type = Event_type.STAT_PROGRAM Then
                         If BS_Master.footswitch(i).entry = currentPatch + 1 Then
                             BS_Master.footswitch(i).entry = currentPatch
                         End If
@@ -442,7 +441,7 @@ Partial Public Class Form1
 
                 'now need to convert the remaining 255 back to patch numbers
                 For i = 0 To 143
-                    If BS_Master.footswitch(i).bankstick = 7 And BS_Master.footswitch(i).event_type = 4 Then
+                    If BS_Master.footswitch(i).bankstick = 7 And BS_Master.footswitch(i).event_type = Event_type.STAT_PROGRAM Then
                         If BS_Master.footswitch(i).entry = 255 Then
                             BS_Master.footswitch(i).entry = currentPatch + 1
                         End If

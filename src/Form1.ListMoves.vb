@@ -59,19 +59,19 @@ Partial Public Class Form1
                 ' Footswitches are numbered 0 to 143.
                 For i = 0 To 143 'footswitches
                     ' Only footswitches that point at this device's program-change rows are
-                    ' touched: bankstick equals currentDeviceNum and event_type is 4. References
+                    ' touched: bankstick equals currentDeviceNum and event_type is STAT_PROGRAM. References
                     ' to other devices, or to other event types, keep their entry number.
-                    If BS_Master.footswitch(i).bankstick = currentDeviceNum And BS_Master.footswitch(i).event_type = 4 And BS_Master.footswitch(i).entry = currentProgramChange Then
+                    If BS_Master.footswitch(i).bankstick = currentDeviceNum And BS_Master.footswitch(i).event_type = Event_type.STAT_PROGRAM And BS_Master.footswitch(i).entry = currentProgramChange Then
                         BS_Master.footswitch(i).entry = CByte(255)
                     End If
                 Next
                 For i = 0 To 143 'footswitches
-                    If BS_Master.footswitch(i).bankstick = currentDeviceNum And BS_Master.footswitch(i).event_type = 4 And BS_Master.footswitch(i).entry = currentProgramChange - 1 Then
+                    If BS_Master.footswitch(i).bankstick = currentDeviceNum And BS_Master.footswitch(i).event_type = Event_type.STAT_PROGRAM And BS_Master.footswitch(i).entry = currentProgramChange - 1 Then
                         BS_Master.footswitch(i).entry = CByte(currentProgramChange)
                     End If
                 Next
                 For i = 0 To 143 'footswitches
-                    If BS_Master.footswitch(i).bankstick = currentDeviceNum And BS_Master.footswitch(i).event_type = 4 And BS_Master.footswitch(i).entry = 255 Then
+                    If BS_Master.footswitch(i).bankstick = currentDeviceNum And BS_Master.footswitch(i).event_type = Event_type.STAT_PROGRAM And BS_Master.footswitch(i).entry = 255 Then
                         BS_Master.footswitch(i).entry = CByte(currentProgramChange - 1)
                     End If
                 Next
@@ -83,17 +83,17 @@ Partial Public Class Form1
                 ' enough because a step's entry is only compared with itself.
                 For i = 0 To 127 'patches
                     For j = 0 To 31 'steps
-                        If BS_Master.patch(i).patch_action(j).bankstick = currentDeviceNum And BS_Master.patch(i).patch_action(j).event_type = 4 And BS_Master.patch(i).patch_action(j).event_entry = currentProgramChange Then
+                        If BS_Master.patch(i).patch_action(j).bankstick = currentDeviceNum And BS_Master.patch(i).patch_action(j).event_type = Event_type.STAT_PROGRAM And BS_Master.patch(i).patch_action(j).event_entry = currentProgramChange Then
                             BS_Master.patch(i).patch_action(j).event_entry = CByte(255)
                         End If
                     Next
                     For j = 0 To 31 'steps
-                        If BS_Master.patch(i).patch_action(j).bankstick = currentDeviceNum And BS_Master.patch(i).patch_action(j).event_type = 4 And BS_Master.patch(i).patch_action(j).event_entry = currentProgramChange - 1 Then
+                        If BS_Master.patch(i).patch_action(j).bankstick = currentDeviceNum And BS_Master.patch(i).patch_action(j).event_type = Event_type.STAT_PROGRAM And BS_Master.patch(i).patch_action(j).event_entry = currentProgramChange - 1 Then
                             BS_Master.patch(i).patch_action(j).event_entry = CByte(currentProgramChange)
                         End If
                     Next
                     For j = 0 To 31 'steps
-                        If BS_Master.patch(i).patch_action(j).bankstick = currentDeviceNum And BS_Master.patch(i).patch_action(j).event_type = 4 And BS_Master.patch(i).patch_action(j).event_entry = 255 Then
+                        If BS_Master.patch(i).patch_action(j).bankstick = currentDeviceNum And BS_Master.patch(i).patch_action(j).event_type = Event_type.STAT_PROGRAM And BS_Master.patch(i).patch_action(j).event_entry = 255 Then
                             BS_Master.patch(i).patch_action(j).event_entry = CByte(currentProgramChange - 1)
                         End If
                     Next
@@ -116,17 +116,17 @@ Partial Public Class Form1
             If PC_Foot_CheckBox_MoveSettingsAswell.Checked = True Then
                 Dim i As Integer = 0
                 For i = 0 To 143 'footswitches
-                    If BS_Master.footswitch(i).bankstick = currentDeviceNum And BS_Master.footswitch(i).event_type = 4 And BS_Master.footswitch(i).entry = currentProgramChange Then
+                    If BS_Master.footswitch(i).bankstick = currentDeviceNum And BS_Master.footswitch(i).event_type = Event_type.STAT_PROGRAM And BS_Master.footswitch(i).entry = currentProgramChange Then
                         BS_Master.footswitch(i).entry = CByte(255)
                     End If
                 Next
                 For i = 0 To 143 'footswitches
-                    If BS_Master.footswitch(i).bankstick = currentDeviceNum And BS_Master.footswitch(i).event_type = 4 And BS_Master.footswitch(i).entry = currentProgramChange + 1 Then
+                    If BS_Master.footswitch(i).bankstick = currentDeviceNum And BS_Master.footswitch(i).event_type = Event_type.STAT_PROGRAM And BS_Master.footswitch(i).entry = currentProgramChange + 1 Then
                         BS_Master.footswitch(i).entry = CByte(currentProgramChange)
                     End If
                 Next
                 For i = 0 To 143 'footswitches
-                    If BS_Master.footswitch(i).bankstick = currentDeviceNum And BS_Master.footswitch(i).event_type = 4 And BS_Master.footswitch(i).entry = 255 Then
+                    If BS_Master.footswitch(i).bankstick = currentDeviceNum And BS_Master.footswitch(i).event_type = Event_type.STAT_PROGRAM And BS_Master.footswitch(i).entry = 255 Then
                         BS_Master.footswitch(i).entry = CByte(currentProgramChange + 1)
                     End If
                 Next
@@ -136,17 +136,17 @@ Partial Public Class Form1
                 Dim j As Integer = 0
                 For i = 0 To 127
                     For j = 0 To 31
-                        If BS_Master.patch(i).patch_action(j).bankstick = currentDeviceNum And BS_Master.patch(i).patch_action(j).event_type = 4 And BS_Master.patch(i).patch_action(j).event_entry = currentProgramChange Then
+                        If BS_Master.patch(i).patch_action(j).bankstick = currentDeviceNum And BS_Master.patch(i).patch_action(j).event_type = Event_type.STAT_PROGRAM And BS_Master.patch(i).patch_action(j).event_entry = currentProgramChange Then
                             BS_Master.patch(i).patch_action(j).event_entry = CByte(255)
                         End If
                     Next
                     For j = 0 To 31
-                        If BS_Master.patch(i).patch_action(j).bankstick = currentDeviceNum And BS_Master.patch(i).patch_action(j).event_type = 4 And BS_Master.patch(i).patch_action(j).event_entry = currentProgramChange + 1 Then
+                        If BS_Master.patch(i).patch_action(j).bankstick = currentDeviceNum And BS_Master.patch(i).patch_action(j).event_type = Event_type.STAT_PROGRAM And BS_Master.patch(i).patch_action(j).event_entry = currentProgramChange + 1 Then
                             BS_Master.patch(i).patch_action(j).event_entry = CByte(currentProgramChange)
                         End If
                     Next
                     For j = 0 To 31
-                        If BS_Master.patch(i).patch_action(j).bankstick = currentDeviceNum And BS_Master.patch(i).patch_action(j).event_type = 4 And BS_Master.patch(i).patch_action(j).event_entry = 255 Then
+                        If BS_Master.patch(i).patch_action(j).bankstick = currentDeviceNum And BS_Master.patch(i).patch_action(j).event_type = Event_type.STAT_PROGRAM And BS_Master.patch(i).patch_action(j).event_entry = 255 Then
                             BS_Master.patch(i).patch_action(j).event_entry = CByte(currentProgramChange + 1)
                         End If
                     Next
@@ -175,22 +175,22 @@ Partial Public Class Form1
     Private Sub Control_move_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Control_Down.Click, Button_Control_Up.Click
 
         ' Control-change moves follow the same three-pass remap as program changes, but match
-        ' event_type 3 instead of 4.
+        ' STAT_CONTROL instead of STAT_PROGRAM.
         If sender.tag = "up" And currentControlChange > 0 Then
             If CC_Foot_CheckBox_MoveSettingsAswell.Checked = True Then
                 Dim i As Integer = 0
                 For i = 0 To 143 'footswitches
-                    If BS_Master.footswitch(i).bankstick = currentDeviceNum And BS_Master.footswitch(i).event_type = 3 And BS_Master.footswitch(i).entry = currentControlChange Then
+                    If BS_Master.footswitch(i).bankstick = currentDeviceNum And BS_Master.footswitch(i).event_type = Event_type.STAT_CONTROL And BS_Master.footswitch(i).entry = currentControlChange Then
                         BS_Master.footswitch(i).entry = CByte(255)
                     End If
                 Next
                 For i = 0 To 143 'footswitches
-                    If BS_Master.footswitch(i).bankstick = currentDeviceNum And BS_Master.footswitch(i).event_type = 3 And BS_Master.footswitch(i).entry = currentControlChange - 1 Then
+                    If BS_Master.footswitch(i).bankstick = currentDeviceNum And BS_Master.footswitch(i).event_type = Event_type.STAT_CONTROL And BS_Master.footswitch(i).entry = currentControlChange - 1 Then
                         BS_Master.footswitch(i).entry = CByte(currentControlChange)
                     End If
                 Next
                 For i = 0 To 143 'footswitches
-                    If BS_Master.footswitch(i).bankstick = currentDeviceNum And BS_Master.footswitch(i).event_type = 3 And BS_Master.footswitch(i).entry = 255 Then
+                    If BS_Master.footswitch(i).bankstick = currentDeviceNum And BS_Master.footswitch(i).event_type = Event_type.STAT_CONTROL And BS_Master.footswitch(i).entry = 255 Then
                         BS_Master.footswitch(i).entry = CByte(currentControlChange - 1)
                     End If
                 Next
@@ -203,17 +203,17 @@ Partial Public Class Form1
                 Dim j As Integer = 0
                 For i = 0 To 7
                     For j = 0 To 127
-                        If BS_Master.pedal(i).midi_setting(j).bankstick = currentDeviceNum And BS_Master.pedal(i).midi_setting(j).event_type = 3 And BS_Master.pedal(i).midi_setting(j).entry = currentControlChange Then
+                        If BS_Master.pedal(i).midi_setting(j).bankstick = currentDeviceNum And BS_Master.pedal(i).midi_setting(j).event_type = Event_type.STAT_CONTROL And BS_Master.pedal(i).midi_setting(j).entry = currentControlChange Then
                             BS_Master.pedal(i).midi_setting(j).entry = CByte(255)
                         End If
                     Next
                     For j = 0 To 127
-                        If BS_Master.pedal(i).midi_setting(j).bankstick = currentDeviceNum And BS_Master.pedal(i).midi_setting(j).event_type = 3 And BS_Master.pedal(i).midi_setting(j).entry = currentControlChange - 1 Then
+                        If BS_Master.pedal(i).midi_setting(j).bankstick = currentDeviceNum And BS_Master.pedal(i).midi_setting(j).event_type = Event_type.STAT_CONTROL And BS_Master.pedal(i).midi_setting(j).entry = currentControlChange - 1 Then
                             BS_Master.pedal(i).midi_setting(j).entry = CByte(currentControlChange)
                         End If
                     Next
                     For j = 0 To 127
-                        If BS_Master.pedal(i).midi_setting(j).bankstick = currentDeviceNum And BS_Master.pedal(i).midi_setting(j).event_type = 3 And BS_Master.pedal(i).midi_setting(j).entry = 255 Then
+                        If BS_Master.pedal(i).midi_setting(j).bankstick = currentDeviceNum And BS_Master.pedal(i).midi_setting(j).event_type = Event_type.STAT_CONTROL And BS_Master.pedal(i).midi_setting(j).entry = 255 Then
                             BS_Master.pedal(i).midi_setting(j).entry = CByte(currentControlChange - 1)
                         End If
                     Next
@@ -224,17 +224,17 @@ Partial Public Class Form1
                 Dim j As Integer = 0
                 For i = 0 To 127
                     For j = 0 To 31
-                        If BS_Master.patch(i).patch_action(j).bankstick = currentDeviceNum And BS_Master.patch(i).patch_action(j).event_type = 3 And BS_Master.patch(i).patch_action(j).event_entry = currentControlChange Then
+                        If BS_Master.patch(i).patch_action(j).bankstick = currentDeviceNum And BS_Master.patch(i).patch_action(j).event_type = Event_type.STAT_CONTROL And BS_Master.patch(i).patch_action(j).event_entry = currentControlChange Then
                             BS_Master.patch(i).patch_action(j).event_entry = CByte(255)
                         End If
                     Next
                     For j = 0 To 31
-                        If BS_Master.patch(i).patch_action(j).bankstick = currentDeviceNum And BS_Master.patch(i).patch_action(j).event_type = 3 And BS_Master.patch(i).patch_action(j).event_entry = currentControlChange - 1 Then
+                        If BS_Master.patch(i).patch_action(j).bankstick = currentDeviceNum And BS_Master.patch(i).patch_action(j).event_type = Event_type.STAT_CONTROL And BS_Master.patch(i).patch_action(j).event_entry = currentControlChange - 1 Then
                             BS_Master.patch(i).patch_action(j).event_entry = CByte(currentControlChange)
                         End If
                     Next
                     For j = 0 To 31
-                        If BS_Master.patch(i).patch_action(j).bankstick = currentDeviceNum And BS_Master.patch(i).patch_action(j).event_type = 3 And BS_Master.patch(i).patch_action(j).event_entry = 255 Then
+                        If BS_Master.patch(i).patch_action(j).bankstick = currentDeviceNum And BS_Master.patch(i).patch_action(j).event_type = Event_type.STAT_CONTROL And BS_Master.patch(i).patch_action(j).event_entry = 255 Then
                             BS_Master.patch(i).patch_action(j).event_entry = CByte(currentControlChange - 1)
                         End If
                     Next
@@ -251,17 +251,17 @@ Partial Public Class Form1
             If CC_Foot_CheckBox_MoveSettingsAswell.Checked = True Then
                 Dim i As Integer = 0
                 For i = 0 To 143 'footswitches
-                    If BS_Master.footswitch(i).bankstick = currentDeviceNum And BS_Master.footswitch(i).event_type = 3 And BS_Master.footswitch(i).entry = currentControlChange Then
+                    If BS_Master.footswitch(i).bankstick = currentDeviceNum And BS_Master.footswitch(i).event_type = Event_type.STAT_CONTROL And BS_Master.footswitch(i).entry = currentControlChange Then
                         BS_Master.footswitch(i).entry = CByte(255)
                     End If
                 Next
                 For i = 0 To 143 'footswitches
-                    If BS_Master.footswitch(i).bankstick = currentDeviceNum And BS_Master.footswitch(i).event_type = 3 And BS_Master.footswitch(i).entry = currentControlChange + 1 Then
+                    If BS_Master.footswitch(i).bankstick = currentDeviceNum And BS_Master.footswitch(i).event_type = Event_type.STAT_CONTROL And BS_Master.footswitch(i).entry = currentControlChange + 1 Then
                         BS_Master.footswitch(i).entry = CByte(currentControlChange)
                     End If
                 Next
                 For i = 0 To 143 'footswitches
-                    If BS_Master.footswitch(i).bankstick = currentDeviceNum And BS_Master.footswitch(i).event_type = 3 And BS_Master.footswitch(i).entry = 255 Then
+                    If BS_Master.footswitch(i).bankstick = currentDeviceNum And BS_Master.footswitch(i).event_type = Event_type.STAT_CONTROL And BS_Master.footswitch(i).entry = 255 Then
                         BS_Master.footswitch(i).entry = CByte(currentControlChange + 1)
                     End If
                 Next
@@ -271,17 +271,17 @@ Partial Public Class Form1
                 Dim j As Integer = 0
                 For i = 0 To 7
                     For j = 0 To 127
-                        If BS_Master.pedal(i).midi_setting(j).bankstick = currentDeviceNum And BS_Master.pedal(i).midi_setting(j).event_type = 3 And BS_Master.pedal(i).midi_setting(j).entry = currentControlChange Then
+                        If BS_Master.pedal(i).midi_setting(j).bankstick = currentDeviceNum And BS_Master.pedal(i).midi_setting(j).event_type = Event_type.STAT_CONTROL And BS_Master.pedal(i).midi_setting(j).entry = currentControlChange Then
                             BS_Master.pedal(i).midi_setting(j).entry = CByte(255)
                         End If
                     Next
                     For j = 0 To 127
-                        If BS_Master.pedal(i).midi_setting(j).bankstick = currentDeviceNum And BS_Master.pedal(i).midi_setting(j).event_type = 3 And BS_Master.pedal(i).midi_setting(j).entry = currentControlChange + 1 Then
+                        If BS_Master.pedal(i).midi_setting(j).bankstick = currentDeviceNum And BS_Master.pedal(i).midi_setting(j).event_type = Event_type.STAT_CONTROL And BS_Master.pedal(i).midi_setting(j).entry = currentControlChange + 1 Then
                             BS_Master.pedal(i).midi_setting(j).entry = CByte(currentControlChange)
                         End If
                     Next
                     For j = 0 To 127
-                        If BS_Master.pedal(i).midi_setting(j).bankstick = currentDeviceNum And BS_Master.pedal(i).midi_setting(j).event_type = 3 And BS_Master.pedal(i).midi_setting(j).entry = 255 Then
+                        If BS_Master.pedal(i).midi_setting(j).bankstick = currentDeviceNum And BS_Master.pedal(i).midi_setting(j).event_type = Event_type.STAT_CONTROL And BS_Master.pedal(i).midi_setting(j).entry = 255 Then
                             BS_Master.pedal(i).midi_setting(j).entry = CByte(currentControlChange + 1)
                         End If
                     Next
@@ -292,17 +292,17 @@ Partial Public Class Form1
                 Dim j As Integer = 0
                 For i = 0 To 127
                     For j = 0 To 31
-                        If BS_Master.patch(i).patch_action(j).bankstick = currentDeviceNum And BS_Master.patch(i).patch_action(j).event_type = 3 And BS_Master.patch(i).patch_action(j).event_entry = currentControlChange Then
+                        If BS_Master.patch(i).patch_action(j).bankstick = currentDeviceNum And BS_Master.patch(i).patch_action(j).event_type = Event_type.STAT_CONTROL And BS_Master.patch(i).patch_action(j).event_entry = currentControlChange Then
                             BS_Master.patch(i).patch_action(j).event_entry = CByte(255)
                         End If
                     Next
                     For j = 0 To 31
-                        If BS_Master.patch(i).patch_action(j).bankstick = currentDeviceNum And BS_Master.patch(i).patch_action(j).event_type = 3 And BS_Master.patch(i).patch_action(j).event_entry = currentControlChange + 1 Then
+                        If BS_Master.patch(i).patch_action(j).bankstick = currentDeviceNum And BS_Master.patch(i).patch_action(j).event_type = Event_type.STAT_CONTROL And BS_Master.patch(i).patch_action(j).event_entry = currentControlChange + 1 Then
                             BS_Master.patch(i).patch_action(j).event_entry = CByte(currentControlChange)
                         End If
                     Next
                     For j = 0 To 31
-                        If BS_Master.patch(i).patch_action(j).bankstick = currentDeviceNum And BS_Master.patch(i).patch_action(j).event_type = 3 And BS_Master.patch(i).patch_action(j).event_entry = 255 Then
+                        If BS_Master.patch(i).patch_action(j).bankstick = currentDeviceNum And BS_Master.patch(i).patch_action(j).event_type = Event_type.STAT_CONTROL And BS_Master.patch(i).patch_action(j).event_entry = 255 Then
                             BS_Master.patch(i).patch_action(j).event_entry = CByte(currentControlChange + 1)
                         End If
                     Next

@@ -241,12 +241,12 @@ Partial Public Class Form1
         Select Case event_type
             ' Type 4 lists program change names, type 3 lists control change names, and every
             ' other type lists note numbers.
-            Case 4
+            Case PBObjects.Event_type.STAT_PROGRAM
                 'its a program change
                 For temp_loop_index = 0 To 127
                     Patch_ComboBox_entry.Items.Add(temp_loop_index & ": " & BS_Device(bs_index).prog_change(temp_loop_index).name)
                 Next
-            Case 3
+            Case PBObjects.Event_type.STAT_CONTROL
                 'its a control change
                 For temp_loop_index = 0 To 127
                     Patch_ComboBox_entry.Items.Add(temp_loop_index & ": " & BS_Device(bs_index).cc_change(temp_loop_index).name)

@@ -311,7 +311,7 @@ Partial Public Class Form1
 
         ' Type 4 lists program-change names. Banksticks 0 to 6 use that device's names, and
         ' bankstick 7 uses the master patch names.
-        If Foot_ComboBox_Type.SelectedIndex = 4 Then
+        If Foot_ComboBox_Type.SelectedIndex = Event_type.STAT_PROGRAM Then
             If Foot_ComboBox_BS.SelectedIndex < 7 Then
                 For i = 0 To 127
                     ' The list is filled by replacing Items(0) to Items(127), which requires the
@@ -323,7 +323,7 @@ Partial Public Class Form1
                     Foot_ComboBox_Event.Items(i) = i & ": " & BS_Master.patch(i).name
                 Next
             End If
-        ElseIf Foot_ComboBox_Type.SelectedIndex = 3 Then
+        ElseIf Foot_ComboBox_Type.SelectedIndex = Event_type.STAT_CONTROL Then
             'update CC selection if This is a CC message
             If Foot_ComboBox_BS.SelectedIndex = 7 Then
                 Foot_ComboBox_BS.SelectedIndex = 0
@@ -331,7 +331,7 @@ Partial Public Class Form1
             For i = 0 To 127
                 Foot_ComboBox_Event.Items(i) = i & ": " & BS_Device(Foot_ComboBox_BS.SelectedIndex).cc_change(i).name
             Next
-        ElseIf Foot_ComboBox_Type.SelectedIndex = 7 Then
+        ElseIf Foot_ComboBox_Type.SelectedIndex = Event_type.STAT_SPECIAL Then
             ' Cue and relay commands belong only to bankstick 7, so choosing this type forces
             ' bankstick 7.
             If Foot_ComboBox_BS.SelectedIndex < 7 Then

@@ -671,7 +671,7 @@ Public Module PBObjects
             ' 22 becomes "22", which parses to 34, so it matches HexToDec("22") below.
             Dim temp4 As Byte = CByte(HexToDec(CStr(temp And HexToDec("7f"))))
 
-            If (1 = temp3) Then
+            If (BS_type = temp3) Then
                 Select Case temp4
 
                     Case HexToDec("22") '34
@@ -981,9 +981,8 @@ Public Module PBObjects
                 prog_change(temp) = New midi_row
                 prog_change(temp).name = "Program " & temp
                 cc_change(temp) = New midi_row
-                ' handler is a String, so the Integer 7 is stored as "7", the same number as
-                ' Handler_type.VALUE.
-                cc_change(temp).handler = 7
+                ' handler is a String, so Handler_type.VALUE is stored as "7".
+                cc_change(temp).handler = Handler_type.VALUE
                 cc_change(temp).name = "Control " & temp
             Next
 
@@ -1034,7 +1033,7 @@ Public Module PBObjects
             Dim temp3 As Byte = temp >> 7
             Dim temp4 As Byte = CByte(HexToDec(CStr(temp And HexToDec("7f"))))
 
-            If (0 = temp3) Then
+            If (BS_type = temp3) Then
                 Select Case temp4
                     Case HexToDec("22")
                         fill_variables_from_bankstick_v22(bankstick_file)
