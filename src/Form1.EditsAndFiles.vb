@@ -115,13 +115,10 @@ Partial Public Class Form1
         If Drag Then
             Dim x, y As Integer
 
-            x = Control.MousePosition.X
             ' The screen mouse position is turned into a position inside the footswitch tab by
             ' subtracting the form, tab control and tab page origins, then the fixed offsets 18
             ' and 47.
-            y = x - Me.Location.X - TabControl1.Location.X
-
-            x = y - TabMasterFootswitch.Location.X - 18
+            x = Control.MousePosition.X - Me.Location.X - TabControl1.Location.X - TabMasterFootswitch.Location.X - 18
             y = Control.MousePosition.Y - Me.Location.Y - TabControl1.Location.Y - TabMasterFootswitch.Location.Y - 47
 
             ' Rounding x / 100 to one decimal snaps the button to a 10-pixel grid, for example 237
@@ -207,13 +204,10 @@ Partial Public Class Form1
             Exit Sub
         End If
 
-        Dim banked_to_static_answer As Byte
         Dim NewFootswitch As DIN_row
         Dim ComparingFootswitch As Integer
 
-        banked_to_static_answer = MsgBox("This will change all settings under this button in other banks to match", MsgBoxStyle.YesNo, "Are you sure?")
-
-        If banked_to_static_answer = MsgBoxResult.Yes Then
+        If MsgBox("This will change all settings under this button in other banks to match", MsgBoxStyle.YesNo, "Are you sure?") = MsgBoxResult.Yes Then
             NewFootswitch = BS_Master.footswitch(currentFootSwitch)
             For j = 0 To max_bank
                 ' Index for each bank is 16 static slots, then one run of Num_Banked_FootSwitches
@@ -323,7 +317,6 @@ Partial Public Class Form1
     Private Sub Blank_CheckedChanged(ByVal sender As System.Windows.Forms.CheckBox, ByVal e As System.EventArgs) Handles CheckBox1.Click, CheckBox2.Click
         sender.Checked = True
         sender.CheckState = sender.Tag
-        Exit Sub
     End Sub
 
 
@@ -346,10 +339,8 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Pedal_Button_DynToStatic_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Pedal_Button_DynToStatic.Click
-        Dim dyn_to_stat As Byte
-        dyn_to_stat = MsgBox("This will change all settings for this pedal to match setting 0", MsgBoxStyle.YesNo, "Are you sure?")
         ' Each of the 128 settings is set from setting 0, then the list selects entry 0.
-        If dyn_to_stat = MsgBoxResult.Yes Then
+        If MsgBox("This will change all settings for this pedal to match setting 0", MsgBoxStyle.YesNo, "Are you sure?") = MsgBoxResult.Yes Then
             For i = 0 To 127
                 BS_Master.pedal(currentPedal).midi_setting(i) = BS_Master.pedal(currentPedal).midi_setting(0).toAIN
             Next
@@ -502,8 +493,6 @@ Partial Public Class Form1
             BS_Master.pedal(currentPedal).midi_setting(currentPedalPatch + 1) = temp
             Pedal_Patch_ListBox.SelectedIndex = currentPedalPatch + 1
         End If
-
-        Exit Sub
     End Sub
 
 
@@ -540,7 +529,6 @@ Partial Public Class Form1
                 outFile.Write(BS_Device(i).bankstick_file.toByteArray(), 0, HexToDec("8000"))
             Next
             outFile.Close()
-            Exit Sub
         End If
     End Sub
 

@@ -62,17 +62,17 @@ Partial Public Class Form1
                     ' touched: bankstick equals currentDeviceNum and event_type is STAT_PROGRAM. References
                     ' to other devices, or to other event types, keep their entry number.
                     If BS_Master.footswitch(i).bankstick = currentDeviceNum And BS_Master.footswitch(i).event_type = Event_type.STAT_PROGRAM And BS_Master.footswitch(i).entry = currentProgramChange Then
-                        BS_Master.footswitch(i).entry = CByte(255)
+                        BS_Master.footswitch(i).entry = 255
                     End If
                 Next
                 For i = 0 To 143 'footswitches
                     If BS_Master.footswitch(i).bankstick = currentDeviceNum And BS_Master.footswitch(i).event_type = Event_type.STAT_PROGRAM And BS_Master.footswitch(i).entry = currentProgramChange - 1 Then
-                        BS_Master.footswitch(i).entry = CByte(currentProgramChange)
+                        BS_Master.footswitch(i).entry = currentProgramChange
                     End If
                 Next
                 For i = 0 To 143 'footswitches
                     If BS_Master.footswitch(i).bankstick = currentDeviceNum And BS_Master.footswitch(i).event_type = Event_type.STAT_PROGRAM And BS_Master.footswitch(i).entry = 255 Then
-                        BS_Master.footswitch(i).entry = CByte(currentProgramChange - 1)
+                        BS_Master.footswitch(i).entry = currentProgramChange - 1
                     End If
                 Next
             End If
@@ -84,17 +84,17 @@ Partial Public Class Form1
                 For i = 0 To 127 'patches
                     For j = 0 To 31 'steps
                         If BS_Master.patch(i).patch_action(j).bankstick = currentDeviceNum And BS_Master.patch(i).patch_action(j).event_type = Event_type.STAT_PROGRAM And BS_Master.patch(i).patch_action(j).event_entry = currentProgramChange Then
-                            BS_Master.patch(i).patch_action(j).event_entry = CByte(255)
+                            BS_Master.patch(i).patch_action(j).event_entry = 255
                         End If
                     Next
                     For j = 0 To 31 'steps
                         If BS_Master.patch(i).patch_action(j).bankstick = currentDeviceNum And BS_Master.patch(i).patch_action(j).event_type = Event_type.STAT_PROGRAM And BS_Master.patch(i).patch_action(j).event_entry = currentProgramChange - 1 Then
-                            BS_Master.patch(i).patch_action(j).event_entry = CByte(currentProgramChange)
+                            BS_Master.patch(i).patch_action(j).event_entry = currentProgramChange
                         End If
                     Next
                     For j = 0 To 31 'steps
                         If BS_Master.patch(i).patch_action(j).bankstick = currentDeviceNum And BS_Master.patch(i).patch_action(j).event_type = Event_type.STAT_PROGRAM And BS_Master.patch(i).patch_action(j).event_entry = 255 Then
-                            BS_Master.patch(i).patch_action(j).event_entry = CByte(currentProgramChange - 1)
+                            BS_Master.patch(i).patch_action(j).event_entry = currentProgramChange - 1
                         End If
                     Next
                 Next
@@ -117,17 +117,17 @@ Partial Public Class Form1
                 Dim i As Integer = 0
                 For i = 0 To 143 'footswitches
                     If BS_Master.footswitch(i).bankstick = currentDeviceNum And BS_Master.footswitch(i).event_type = Event_type.STAT_PROGRAM And BS_Master.footswitch(i).entry = currentProgramChange Then
-                        BS_Master.footswitch(i).entry = CByte(255)
+                        BS_Master.footswitch(i).entry = 255
                     End If
                 Next
                 For i = 0 To 143 'footswitches
                     If BS_Master.footswitch(i).bankstick = currentDeviceNum And BS_Master.footswitch(i).event_type = Event_type.STAT_PROGRAM And BS_Master.footswitch(i).entry = currentProgramChange + 1 Then
-                        BS_Master.footswitch(i).entry = CByte(currentProgramChange)
+                        BS_Master.footswitch(i).entry = currentProgramChange
                     End If
                 Next
                 For i = 0 To 143 'footswitches
                     If BS_Master.footswitch(i).bankstick = currentDeviceNum And BS_Master.footswitch(i).event_type = Event_type.STAT_PROGRAM And BS_Master.footswitch(i).entry = 255 Then
-                        BS_Master.footswitch(i).entry = CByte(currentProgramChange + 1)
+                        BS_Master.footswitch(i).entry = currentProgramChange + 1
                     End If
                 Next
             End If
@@ -137,17 +137,17 @@ Partial Public Class Form1
                 For i = 0 To 127
                     For j = 0 To 31
                         If BS_Master.patch(i).patch_action(j).bankstick = currentDeviceNum And BS_Master.patch(i).patch_action(j).event_type = Event_type.STAT_PROGRAM And BS_Master.patch(i).patch_action(j).event_entry = currentProgramChange Then
-                            BS_Master.patch(i).patch_action(j).event_entry = CByte(255)
+                            BS_Master.patch(i).patch_action(j).event_entry = 255
                         End If
                     Next
                     For j = 0 To 31
                         If BS_Master.patch(i).patch_action(j).bankstick = currentDeviceNum And BS_Master.patch(i).patch_action(j).event_type = Event_type.STAT_PROGRAM And BS_Master.patch(i).patch_action(j).event_entry = currentProgramChange + 1 Then
-                            BS_Master.patch(i).patch_action(j).event_entry = CByte(currentProgramChange)
+                            BS_Master.patch(i).patch_action(j).event_entry = currentProgramChange
                         End If
                     Next
                     For j = 0 To 31
                         If BS_Master.patch(i).patch_action(j).bankstick = currentDeviceNum And BS_Master.patch(i).patch_action(j).event_type = Event_type.STAT_PROGRAM And BS_Master.patch(i).patch_action(j).event_entry = 255 Then
-                            BS_Master.patch(i).patch_action(j).event_entry = CByte(currentProgramChange + 1)
+                            BS_Master.patch(i).patch_action(j).event_entry = currentProgramChange + 1
                         End If
                     Next
                 Next
@@ -181,17 +181,17 @@ Partial Public Class Form1
                 Dim i As Integer = 0
                 For i = 0 To 143 'footswitches
                     If BS_Master.footswitch(i).bankstick = currentDeviceNum And BS_Master.footswitch(i).event_type = Event_type.STAT_CONTROL And BS_Master.footswitch(i).entry = currentControlChange Then
-                        BS_Master.footswitch(i).entry = CByte(255)
+                        BS_Master.footswitch(i).entry = 255
                     End If
                 Next
                 For i = 0 To 143 'footswitches
                     If BS_Master.footswitch(i).bankstick = currentDeviceNum And BS_Master.footswitch(i).event_type = Event_type.STAT_CONTROL And BS_Master.footswitch(i).entry = currentControlChange - 1 Then
-                        BS_Master.footswitch(i).entry = CByte(currentControlChange)
+                        BS_Master.footswitch(i).entry = currentControlChange
                     End If
                 Next
                 For i = 0 To 143 'footswitches
                     If BS_Master.footswitch(i).bankstick = currentDeviceNum And BS_Master.footswitch(i).event_type = Event_type.STAT_CONTROL And BS_Master.footswitch(i).entry = 255 Then
-                        BS_Master.footswitch(i).entry = CByte(currentControlChange - 1)
+                        BS_Master.footswitch(i).entry = currentControlChange - 1
                     End If
                 Next
             End If
@@ -204,17 +204,17 @@ Partial Public Class Form1
                 For i = 0 To 7
                     For j = 0 To 127
                         If BS_Master.pedal(i).midi_setting(j).bankstick = currentDeviceNum And BS_Master.pedal(i).midi_setting(j).event_type = Event_type.STAT_CONTROL And BS_Master.pedal(i).midi_setting(j).entry = currentControlChange Then
-                            BS_Master.pedal(i).midi_setting(j).entry = CByte(255)
+                            BS_Master.pedal(i).midi_setting(j).entry = 255
                         End If
                     Next
                     For j = 0 To 127
                         If BS_Master.pedal(i).midi_setting(j).bankstick = currentDeviceNum And BS_Master.pedal(i).midi_setting(j).event_type = Event_type.STAT_CONTROL And BS_Master.pedal(i).midi_setting(j).entry = currentControlChange - 1 Then
-                            BS_Master.pedal(i).midi_setting(j).entry = CByte(currentControlChange)
+                            BS_Master.pedal(i).midi_setting(j).entry = currentControlChange
                         End If
                     Next
                     For j = 0 To 127
                         If BS_Master.pedal(i).midi_setting(j).bankstick = currentDeviceNum And BS_Master.pedal(i).midi_setting(j).event_type = Event_type.STAT_CONTROL And BS_Master.pedal(i).midi_setting(j).entry = 255 Then
-                            BS_Master.pedal(i).midi_setting(j).entry = CByte(currentControlChange - 1)
+                            BS_Master.pedal(i).midi_setting(j).entry = currentControlChange - 1
                         End If
                     Next
                 Next
@@ -225,17 +225,17 @@ Partial Public Class Form1
                 For i = 0 To 127
                     For j = 0 To 31
                         If BS_Master.patch(i).patch_action(j).bankstick = currentDeviceNum And BS_Master.patch(i).patch_action(j).event_type = Event_type.STAT_CONTROL And BS_Master.patch(i).patch_action(j).event_entry = currentControlChange Then
-                            BS_Master.patch(i).patch_action(j).event_entry = CByte(255)
+                            BS_Master.patch(i).patch_action(j).event_entry = 255
                         End If
                     Next
                     For j = 0 To 31
                         If BS_Master.patch(i).patch_action(j).bankstick = currentDeviceNum And BS_Master.patch(i).patch_action(j).event_type = Event_type.STAT_CONTROL And BS_Master.patch(i).patch_action(j).event_entry = currentControlChange - 1 Then
-                            BS_Master.patch(i).patch_action(j).event_entry = CByte(currentControlChange)
+                            BS_Master.patch(i).patch_action(j).event_entry = currentControlChange
                         End If
                     Next
                     For j = 0 To 31
                         If BS_Master.patch(i).patch_action(j).bankstick = currentDeviceNum And BS_Master.patch(i).patch_action(j).event_type = Event_type.STAT_CONTROL And BS_Master.patch(i).patch_action(j).event_entry = 255 Then
-                            BS_Master.patch(i).patch_action(j).event_entry = CByte(currentControlChange - 1)
+                            BS_Master.patch(i).patch_action(j).event_entry = currentControlChange - 1
                         End If
                     Next
                 Next
@@ -252,17 +252,17 @@ Partial Public Class Form1
                 Dim i As Integer = 0
                 For i = 0 To 143 'footswitches
                     If BS_Master.footswitch(i).bankstick = currentDeviceNum And BS_Master.footswitch(i).event_type = Event_type.STAT_CONTROL And BS_Master.footswitch(i).entry = currentControlChange Then
-                        BS_Master.footswitch(i).entry = CByte(255)
+                        BS_Master.footswitch(i).entry = 255
                     End If
                 Next
                 For i = 0 To 143 'footswitches
                     If BS_Master.footswitch(i).bankstick = currentDeviceNum And BS_Master.footswitch(i).event_type = Event_type.STAT_CONTROL And BS_Master.footswitch(i).entry = currentControlChange + 1 Then
-                        BS_Master.footswitch(i).entry = CByte(currentControlChange)
+                        BS_Master.footswitch(i).entry = currentControlChange
                     End If
                 Next
                 For i = 0 To 143 'footswitches
                     If BS_Master.footswitch(i).bankstick = currentDeviceNum And BS_Master.footswitch(i).event_type = Event_type.STAT_CONTROL And BS_Master.footswitch(i).entry = 255 Then
-                        BS_Master.footswitch(i).entry = CByte(currentControlChange + 1)
+                        BS_Master.footswitch(i).entry = currentControlChange + 1
                     End If
                 Next
             End If
@@ -272,17 +272,17 @@ Partial Public Class Form1
                 For i = 0 To 7
                     For j = 0 To 127
                         If BS_Master.pedal(i).midi_setting(j).bankstick = currentDeviceNum And BS_Master.pedal(i).midi_setting(j).event_type = Event_type.STAT_CONTROL And BS_Master.pedal(i).midi_setting(j).entry = currentControlChange Then
-                            BS_Master.pedal(i).midi_setting(j).entry = CByte(255)
+                            BS_Master.pedal(i).midi_setting(j).entry = 255
                         End If
                     Next
                     For j = 0 To 127
                         If BS_Master.pedal(i).midi_setting(j).bankstick = currentDeviceNum And BS_Master.pedal(i).midi_setting(j).event_type = Event_type.STAT_CONTROL And BS_Master.pedal(i).midi_setting(j).entry = currentControlChange + 1 Then
-                            BS_Master.pedal(i).midi_setting(j).entry = CByte(currentControlChange)
+                            BS_Master.pedal(i).midi_setting(j).entry = currentControlChange
                         End If
                     Next
                     For j = 0 To 127
                         If BS_Master.pedal(i).midi_setting(j).bankstick = currentDeviceNum And BS_Master.pedal(i).midi_setting(j).event_type = Event_type.STAT_CONTROL And BS_Master.pedal(i).midi_setting(j).entry = 255 Then
-                            BS_Master.pedal(i).midi_setting(j).entry = CByte(currentControlChange + 1)
+                            BS_Master.pedal(i).midi_setting(j).entry = currentControlChange + 1
                         End If
                     Next
                 Next
@@ -293,17 +293,17 @@ Partial Public Class Form1
                 For i = 0 To 127
                     For j = 0 To 31
                         If BS_Master.patch(i).patch_action(j).bankstick = currentDeviceNum And BS_Master.patch(i).patch_action(j).event_type = Event_type.STAT_CONTROL And BS_Master.patch(i).patch_action(j).event_entry = currentControlChange Then
-                            BS_Master.patch(i).patch_action(j).event_entry = CByte(255)
+                            BS_Master.patch(i).patch_action(j).event_entry = 255
                         End If
                     Next
                     For j = 0 To 31
                         If BS_Master.patch(i).patch_action(j).bankstick = currentDeviceNum And BS_Master.patch(i).patch_action(j).event_type = Event_type.STAT_CONTROL And BS_Master.patch(i).patch_action(j).event_entry = currentControlChange + 1 Then
-                            BS_Master.patch(i).patch_action(j).event_entry = CByte(currentControlChange)
+                            BS_Master.patch(i).patch_action(j).event_entry = currentControlChange
                         End If
                     Next
                     For j = 0 To 31
                         If BS_Master.patch(i).patch_action(j).bankstick = currentDeviceNum And BS_Master.patch(i).patch_action(j).event_type = Event_type.STAT_CONTROL And BS_Master.patch(i).patch_action(j).event_entry = 255 Then
-                            BS_Master.patch(i).patch_action(j).event_entry = CByte(currentControlChange + 1)
+                            BS_Master.patch(i).patch_action(j).event_entry = currentControlChange + 1
                         End If
                     Next
                 Next

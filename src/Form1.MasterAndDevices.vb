@@ -25,7 +25,6 @@ Partial Public Class Form1
         Dim relay_box As CheckBox
         Dim i As Integer
         For i = 0 To 7
-            relay_box = New CheckBox
             Select Case i
                 Case 0 : relay_box = Relay_CheckBox1
                 Case 1 : relay_box = Relay_CheckBox2
@@ -58,9 +57,9 @@ Partial Public Class Form1
         ' The items of all 7 devices are relabelled in place, with 1-based labels. Each combo
         ' must already have an item at each index.
         For i = 0 To 6
-            Patch_ComboBox_BS.Items(i) = CStr(i + 1) & ": " & BS_Device(i).name
-            Pedal_Patch_ComboBox_BS.Items(i) = CStr(i + 1) & ": " & BS_Device(i).name
-            Foot_ComboBox_BS.Items(i) = CStr(i + 1) & ": " & BS_Device(i).name
+            Patch_ComboBox_BS.Items(i) = (i + 1) & ": " & BS_Device(i).name
+            Pedal_Patch_ComboBox_BS.Items(i) = (i + 1) & ": " & BS_Device(i).name
+            Foot_ComboBox_BS.Items(i) = (i + 1) & ": " & BS_Device(i).name
         Next
     End Sub
     Public Sub update_BS_combox_forMaster()
@@ -121,8 +120,8 @@ Partial Public Class Form1
         Dim list_index As Integer
         For list_index = 0 To 127
             ' This assigns into existing slots, so both list boxes must already hold 128 items.
-            ListBox_Patchs.Items(list_index) = CStr(list_index) & ": " & BS_Master.patch(list_index).name
-            Pedal_Patch_ListBox.Items(list_index) = CStr(list_index) & ": " & BS_Master.patch(list_index).name
+            ListBox_Patchs.Items(list_index) = list_index & ": " & BS_Master.patch(list_index).name
+            Pedal_Patch_ListBox.Items(list_index) = list_index & ": " & BS_Master.patch(list_index).name
         Next
     End Sub
 #End Region
@@ -175,8 +174,8 @@ Partial Public Class Form1
         Device_ListBox_CC.Items.Clear()
         Dim list_index As Integer
         For list_index = 0 To 127
-            Device_ListBox_PC.Items.Add(CStr(list_index) & ": " & BS_Device(currentDeviceNum).prog_change(list_index).name)
-            Device_ListBox_CC.Items.Add(CStr(list_index) & ": " & BS_Device(currentDeviceNum).cc_change(list_index).name)
+            Device_ListBox_PC.Items.Add(list_index & ": " & BS_Device(currentDeviceNum).prog_change(list_index).name)
+            Device_ListBox_CC.Items.Add(list_index & ": " & BS_Device(currentDeviceNum).cc_change(list_index).name)
         Next
         ' The previous PC and CC slots are selected again, so switching devices keeps the same
         ' entry in view.
@@ -208,7 +207,7 @@ Partial Public Class Form1
         Device_Box_VM_numentries.Value = BS_Device(currentDeviceNum).value_map(currentMapNum).num_entries
         Dim list_index As Integer
         For list_index = 0 To 127
-            Device_ListBox_VM.Items.Add(CStr(list_index) & ": " & BS_Device(currentDeviceNum).value_map(currentMapNum).value_name(list_index).name)
+            Device_ListBox_VM.Items.Add(list_index & ": " & BS_Device(currentDeviceNum).value_map(currentMapNum).value_name(list_index).name)
 
         Next
         Device_ListBox_VM.SelectedIndex = 0
@@ -315,7 +314,7 @@ Partial Public Class Form1
 #Region "Keyups and clicks"
     Private Sub Device_Box_PC_Name_Keyup(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Device_Box_PC_Name.KeyUp
         BS_Device(currentDeviceNum).prog_change(currentProgramChange).name = Device_Box_PC_Name.Text
-        Device_ListBox_PC.Items(currentProgramChange) = CStr(currentProgramChange) & ": " & BS_Device(currentDeviceNum).prog_change(currentProgramChange).name
+        Device_ListBox_PC.Items(currentProgramChange) = currentProgramChange & ": " & BS_Device(currentDeviceNum).prog_change(currentProgramChange).name
         update_pedal_event_combobox()
         update_master_event_combobox()
         If Foot_ComboBox_BS.SelectedIndex < 7 Then update_footswitch_event_combobox()
@@ -324,7 +323,7 @@ Partial Public Class Form1
         BS_Device(currentDeviceNum).cc_change(currentControlChange).name = Device_Box_CC_Name.Text
         ' This is the inverse of the handler offset: combo item 0 is saved as handler 1.
         BS_Device(currentDeviceNum).cc_change(currentControlChange).handler = Device_Combo_Handler.SelectedIndex + 1
-        Device_ListBox_CC.Items(currentControlChange) = CStr(currentControlChange) & ": " & BS_Device(currentDeviceNum).cc_change(currentControlChange).name
+        Device_ListBox_CC.Items(currentControlChange) = currentControlChange & ": " & BS_Device(currentDeviceNum).cc_change(currentControlChange).name
         update_pedal_event_combobox()
         update_master_event_combobox()
         If Foot_ComboBox_BS.SelectedIndex < 7 Then update_footswitch_event_combobox()
@@ -339,7 +338,7 @@ Partial Public Class Form1
         If sender Is Device_Box_VMValue AndAlso sender.Value = BS_Device(currentDeviceNum).value_map(currentMapNum).value_name(currentMapStep).value Then Exit Sub
         BS_Device(currentDeviceNum).value_map(currentMapNum).value_name(currentMapStep).name = Device_Box_VM_Name.Text
         BS_Device(currentDeviceNum).value_map(currentMapNum).value_name(currentMapStep).value = Convert.ToByte(Device_Box_VMValue.Value)
-        Device_ListBox_VM.Items(currentMapStep) = CStr(currentMapStep) & ": " & BS_Device(currentDeviceNum).value_map(currentMapNum).value_name(currentMapStep).name
+        Device_ListBox_VM.Items(currentMapStep) = currentMapStep & ": " & BS_Device(currentDeviceNum).value_map(currentMapNum).value_name(currentMapStep).name
     End Sub
     Private Sub Patch_ComboBox_entry_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Patch_ComboBox_entry.DropDownClosed, Patch_Numeric_high.Click, Patch_Numeric_high.KeyUp, Patch_CheckBox_enabled.Click, Patch_Numeric_high.ValueChanged
         If sender Is Patch_Numeric_high AndAlso sender.Value = BS_Master.patch(currentPatch).patch_action(currentPatchStep).value Then Exit Sub
@@ -353,8 +352,8 @@ Partial Public Class Form1
     End Sub
     Private Sub PatchName_TextBox_keyup(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PatchName_TextBox.KeyUp
         BS_Master.patch(currentPatch).name = sender.text
-        ListBox_Patchs.Items(currentPatch) = CStr(currentPatch) & ": " & BS_Master.patch(currentPatch).name
-        Pedal_Patch_ListBox.Items(currentPatch) = CStr(currentPatch) & ": " & BS_Master.patch(currentPatch).name
+        ListBox_Patchs.Items(currentPatch) = currentPatch & ": " & BS_Master.patch(currentPatch).name
+        Pedal_Patch_ListBox.Items(currentPatch) = currentPatch & ": " & BS_Master.patch(currentPatch).name
         update_cue_listbox_display()
         update_cue_comboBox()
         update_footswitch_event_combobox()
@@ -391,13 +390,13 @@ Partial Public Class Form1
     Private Sub Cuelist_TextBox_Name_keyup(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cuelist_TextBox_Name.Keyup
         BS_Master.cuelist(currentCuelist).name = sender.text
         ' Cuelist labels are 1-based, unlike the patch list labels, which start at 0.
-        Cuelist_ListBox.Items(currentCuelist) = CStr(currentCuelist + 1) & ": " & BS_Master.cuelist(currentCuelist).name
+        Cuelist_ListBox.Items(currentCuelist) = (currentCuelist + 1) & ": " & BS_Master.cuelist(currentCuelist).name
     End Sub
     Private Sub Cue_Combo_PatchSelect_closed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cue_Combo_PatchSelect.Dropdownclosed
         BS_Master.cuelist(currentCuelist).cue(currentCue).patchnum = sender.selectedindex
         ' The cue label shows the name of the patch the cue points to. Combo items map one-to-one
         ' to patch numbers.
-        Cue_ListBox.Items(currentCue) = CStr(currentCue + 1) & ": " & BS_Master.patch(BS_Master.cuelist(currentCuelist).cue(currentCue).patchnum).name
+        Cue_ListBox.Items(currentCue) = (currentCue + 1) & ": " & BS_Master.patch(BS_Master.cuelist(currentCuelist).cue(currentCue).patchnum).name
     End Sub
 #End Region
 #Region "sounds"

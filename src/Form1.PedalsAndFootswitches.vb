@@ -35,7 +35,7 @@ Partial Public Class Form1
     Private Sub Pedal_Button_dragdrop(ByVal sender As Button, ByVal e As DragEventArgs) Handles Pedal_Button1.DragDrop, Pedal_Button2.DragDrop, Pedal_Button3.DragDrop, Pedal_Button4.DragDrop, Pedal_Button5.DragDrop, Pedal_Button6.DragDrop, Pedal_Button7.DragDrop, Pedal_Button8.DragDrop
         ' A drop onto the pedal already selected changes nothing, and the UI is not refreshed.
         If currentPedal = sender.Tag Then Exit Sub
-        Dim msg = "Swap Pedals " & CStr(currentPedal + 1) & " and Pedal " & (sender.Tag + 1) & "?"
+        Dim msg = "Swap Pedals " & (currentPedal + 1) & " and Pedal " & (sender.Tag + 1) & "?"
         If MsgBox(msg, MsgBoxStyle.YesNo, "Are you sure?") = MsgBoxResult.Yes Then
             'swap the master pedal settings
             Dim tmp As PBObjects.AIN_pedal = CType(e.Data.GetData(GetType(PBObjects.AIN_pedal)), PBObjects.AIN_pedal)

@@ -68,7 +68,7 @@ Partial Public Class Form1
         For i = 0 To 127
             ' Each cue's patchnum is used as an index into the 128 patches, so it must be between
             ' 0 and 127.
-            Cue_ListBox.Items.Add(i + 1 & ": " & BS_Master.patch(CInt(BS_Master.cuelist(0).cue(i).patchnum)).name)
+            Cue_ListBox.Items.Add(i + 1 & ": " & BS_Master.patch(BS_Master.cuelist(0).cue(i).patchnum).name)
         Next
 
         'blank devicesscombos
@@ -165,7 +165,7 @@ Partial Public Class Form1
 
     Public Sub update_cue_comboBox()
         For i = 0 To 127
-            Cue_Combo_PatchSelect.Items(i) = CStr(i) & ": " & BS_Master.patch(i).name
+            Cue_Combo_PatchSelect.Items(i) = i & ": " & BS_Master.patch(i).name
         Next
     End Sub
 
@@ -180,7 +180,7 @@ Partial Public Class Form1
         For i = 0 To 127
             ' This reads the list box selection instead of currentCuelist, so a cue list must be
             ' selected. An index of -1 would throw.
-            Cue_ListBox.Items(i) = (i + 1) & ": " & BS_Master.patch(CInt(BS_Master.cuelist(Cuelist_ListBox.SelectedIndex).cue(i).patchnum)).name
+            Cue_ListBox.Items(i) = (i + 1) & ": " & BS_Master.patch(BS_Master.cuelist(Cuelist_ListBox.SelectedIndex).cue(i).patchnum).name
         Next
     End Sub
 

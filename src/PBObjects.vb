@@ -18,19 +18,17 @@ Public Module PBObjects
             sTmp = Mid(Hex, iNuance, 1)
             Select Case sTmp
                 Case "A"
-                    sTmp = CStr(10)
+                    sTmp = "10"
                 Case "B"
-                    sTmp = CStr(11)
+                    sTmp = "11"
                 Case "C"
-                    sTmp = CStr(12)
+                    sTmp = "12"
                 Case "D"
-                    sTmp = CStr(13)
+                    sTmp = "13"
                 Case "E"
-                    sTmp = CStr(14)
+                    sTmp = "14"
                 Case "F"
-                    sTmp = CStr(15)
-                Case Else
-                    sTmp = CStr(sTmp)
+                    sTmp = "15"
             End Select
             dblResult = dblResult * 16
             dblResult = dblResult + CDbl(sTmp)
@@ -897,7 +895,7 @@ Public Module PBObjects
                     temp3 = temp3 Or pedal(temp9).midi_setting(temp4).bankstick + 1
                     bankstick_file.write(HexToDec("7000") + temp9 * HexToDec("200") + temp4 * 4 + 3, temp3)
                 Next
-                bankstick_file.write(HexToDec("6ff0") + temp9, CByte(pedal(temp9).fixed))
+                bankstick_file.write(HexToDec("6ff0") + temp9, pedal(temp9).fixed)
             Next
 
         End Sub
@@ -1138,7 +1136,7 @@ Public Module PBObjects
                 bankstick_file.write(HexToDec("20") + (20 * temp) + 16, CByte(cc_change(temp).param1))
                 bankstick_file.write(HexToDec("20") + (20 * temp) + 18, CByte(cc_change(temp).handler))
             Next
-            For temp = CInt(&H80) To CInt(&HFF)
+            For temp = &H80 To &HFF
                 For temp4 = 0 To 15
                     If temp4 < prog_change(temp - &H80).name.Length Then
                         temp6 = prog_change(temp - &H80).name.Substring(temp4, 1)
