@@ -229,7 +229,7 @@ Partial Public Class Form1
         ' Clearing the items drops the selection, so the entry index is captured first and put
         ' back at the end. Every branch adds exactly 128 items, so any index from 0 to 127
         ' survives.
-        Dim selected_bs As Object = Patch_ComboBox_entry.SelectedIndex
+        Dim selected_entry As Object = Patch_ComboBox_entry.SelectedIndex
         ' With no bankstick chosen, device 0 is used so that BS_Device can be indexed.
         If Patch_ComboBox_BS.SelectedIndex < 0 Then Patch_ComboBox_BS.SelectedIndex = 0
 
@@ -257,7 +257,7 @@ Partial Public Class Form1
                 Next
         End Select
 
-        Patch_ComboBox_entry.SelectedIndex = selected_bs
+        Patch_ComboBox_entry.SelectedIndex = selected_entry
 
     End Sub
     Private Sub save_patchStep()

@@ -8,14 +8,14 @@ Public Module PBObjects
     ''' outside 0-9 and A-F makes CDbl throw. Example: "4A0" = 4×256 + 10×16 + 0 = 1184.
     ''' </summary>
     Function HexToDec(ByVal Hex As String) As Double
-        Dim iNuance As Long
+        Dim iPos As Long
         Dim sTmp As String
         Dim dblResult As Double
         Hex = UCase(Hex)
         dblResult = 0
-        For iNuance = 1 To Hex.Length
+        For iPos = 1 To Hex.Length
 
-            sTmp = Mid(Hex, iNuance, 1)
+            sTmp = Mid(Hex, iPos, 1)
             Select Case sTmp
                 Case "A"
                     sTmp = "10"
@@ -123,24 +123,18 @@ Public Module PBObjects
 
             'Device data
             Dim byte_num As Integer
-            Dim channel As Integer
             Dim bit_loc As Integer
-            Dim bankstick_num As Integer
             byte_num = 0
-            channel = 0
             bit_loc = 0
-            bankstick_num = 0
             bs_location = (0)
 
-            Dim patch_num As Integer = 7
-            Dim bit_mask As Double = HexToDec("40")
             Dim stripped_data(8) As Byte
 
             Dim current_state As New readState()
             current_state.Current_State = readState.Check_F0
             Dim header_fill As Integer = 1
             Dim header(11) As Byte
-            Dim temp_int As Integer = 0
+            Dim next_block_start As Integer = 0
             Dim processed_out As Integer = 0
             Dim check_sum As Integer = 0
             Dim start_of_data As Boolean = False
@@ -149,21 +143,16 @@ Public Module PBObjects
             ' so parsing jumps straight to each block start.
             For i As Integer = 0 To UBound(data)
                 If (current_state.Current_State = readState.Check_F0) Then
-                    ' temp_int holds the start of the next block (0, 1184, 2368, ...). Jumping
-                    ' there realigns on every block, whatever state the previous block ended in.
-                    i = temp_int
-                    temp_int += HexToDec("4A0")
+                    ' Blocks start at 0, 1184, 2368, ... Jumping to the next start realigns on
+                    ' every block, whatever state the previous block ended in.
+                    i = next_block_start
+                    next_block_start += HexToDec("4A0")
                     ' processed_out tracks the matching bank offset (0, 1024, 2048, ...). byte_num
                     ' and the other counters restart here for each block.
                     bs_location = processed_out
                     processed_out += &H400
                     byte_num = (0)
-                    channel = 0
                     bit_loc = 0
-                    bankstick_num = 0
-
-                    patch_num = 7
-                    bit_mask = HexToDec("40")
 
                     If (data(i) = HexToDec("F0")) Then
                     End If
@@ -221,9 +210,9 @@ Public Module PBObjects
                     current_state.Current_State = readState.Check_F0
                 End If
 
-                ' temp_int - 3 is three bytes before the next block start. A group that completes
-                ' past that point switches the state to reading the checksum.
-                If (i > (temp_int - 3) And start_of_data) Then
+                ' A group that completes past three bytes before the next block start switches the
+                ' state to reading the checksum.
+                If (i > (next_block_start - 3) And start_of_data) Then
                     start_of_data = False
                     current_state.Current_State = readState.Read_CheckSum
                 End If
@@ -279,18 +268,15 @@ Public Module PBObjects
             Dim temp As New sysex_file
 
             Dim data_buffer(11) As Byte
-            Dim stripped_data(8) As Byte
-            Dim header_data(7) As Byte
 
             ' Each SysEx block carries &H400 = 1024 bank bytes: 146 groups of 7 bytes (1022) plus
             ' a 2-byte tail. With data_size = &H401 = 1025, size_high = 1025 >> 10 = 1 and
             ' size_low = (1025 >> 3) And &H7F = 0.
             Dim data_size As Integer = HexToDec("401")
             Dim data_point As Integer = 0
-            Dim header_fill As Integer = 0
             Dim check_sum As Integer
             Dim bit_loc As Integer
-            Dim stripped_header(8) As Byte
+            Dim packed_data(8) As Byte
             Dim temp_long As ULong
             ' &H10000 = 65536 gives address_high = 64 and address_low = 0. address_high then rises
             ' by size_high (1) per block, so block n carries 64 + n.
@@ -337,14 +323,14 @@ Public Module PBObjects
                     'Fill the bytes
                     bit_loc = 7
                     For k As Integer = 0 To 7
-                        stripped_header(bit_loc) = temp_long And HexToDec("7f")
+                        packed_data(bit_loc) = temp_long And HexToDec("7f")
                         temp_long = temp_long >> 7
                         bit_loc = bit_loc - 1
                     Next
                     For j As Integer = 0 To 7
-                        temp.append(stripped_header(j))
+                        temp.append(packed_data(j))
                         ' The checksum covers only the packed data bytes, not the 11 header bytes.
-                        check_sum = (check_sum + stripped_header(j)) And HexToDec("FF")
+                        check_sum = (check_sum + packed_data(j)) And HexToDec("FF")
                     Next
                 Next
 
@@ -360,13 +346,13 @@ Public Module PBObjects
                 'Fill the bytes
                 bit_loc = 2
                 For k As Integer = 0 To 2
-                    stripped_header(bit_loc) = temp_long And HexToDec("7f")
+                    packed_data(bit_loc) = temp_long And HexToDec("7f")
                     temp_long = temp_long >> 7
                     bit_loc = bit_loc - 1
                 Next
                 For j As Integer = 0 To 2
-                    temp.append(stripped_header(j))
-                    check_sum = check_sum + stripped_header(j) And HexToDec("FF")
+                    temp.append(packed_data(j))
+                    check_sum = check_sum + packed_data(j) And HexToDec("FF")
                 Next
                 ' Negating the sum modulo 128 makes the data bytes plus the checksum add up to a
                 ' multiple of 128. Example: a sum of &H45 gives a checksum of &H3B.
