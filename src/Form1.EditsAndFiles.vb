@@ -292,27 +292,6 @@ Partial Public Class Form1
             Foot_Timer_drag.Enabled = False
         End If
     End Sub
-    Private Sub Foot_Static_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _
-    Foot_Static_Button1.Click, Foot_Static_Button2.Click, Foot_Static_Button3.Click, Foot_Static_Button4.Click, Foot_Static_Button5.Click, Foot_Static_Button6.Click, Foot_Static_Button7.Click, Foot_Static_Button8.Click, _
-    Foot_Static_Button9.Click, Foot_Static_Button10.Click, Foot_Static_Button11.Click, Foot_Static_Button12.Click, Foot_Static_Button13.Click, Foot_Static_Button14.Click, Foot_Static_Button15.Click, Foot_Static_Button16.Click
-        Exit Sub
-    End Sub
-
-    Private Sub Foot_Button_up(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
-        Exit Sub
-    End Sub
-    Private Sub Foot_Button_down(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
-        Exit Sub
-    End Sub
-
-    Private Sub Foot_Banked_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _
-    Foot_Banked_Button1.Click, Foot_Banked_Button2.Click, Foot_Banked_Button3.Click, Foot_Banked_Button4.Click, Foot_Banked_Button5.Click, Foot_Banked_Button6.Click, Foot_Banked_Button7.Click, Foot_Banked_Button8.Click, _
-    Foot_Banked_Button9.Click, Foot_Banked_Button10.Click, Foot_Banked_Button11.Click, Foot_Banked_Button12.Click, Foot_Banked_Button13.Click, Foot_Banked_Button14.Click, Foot_Banked_Button15.Click, Foot_Banked_Button16.Click
-        Exit Sub
-    End Sub
-    Private Sub Foot_Button_Drag(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
-        Exit Sub
-    End Sub
 
     Private Sub Blank_CheckedChanged(ByVal sender As System.Windows.Forms.CheckBox, ByVal e As System.EventArgs) Handles CheckBox1.Click, CheckBox2.Click
         sender.Checked = True
@@ -616,15 +595,5 @@ Partial Public Class Form1
         End If
     End Sub
 
-
-
-
-    Private Sub Master_Button_Save_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
-
-    End Sub
-    Private Sub Button_Load_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
-
-
-    End Sub
 
 End Class
