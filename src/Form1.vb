@@ -9,13 +9,6 @@ Partial Public Class Form1
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
-    ''' <summary>
-    ''' The Windows Forms Designer owns every WithEvents field in this region and rewrites the
-    ''' region when the form is edited in it, so hand edits between the region markers can be
-    ''' lost. Handlers attach through Handles clauses that name these fields. Renaming a field
-    ''' means updating each clause that names it. Assigning another control to a field moves its
-    ''' handlers to the new control.
-    ''' </summary>
     Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
     Friend WithEvents TabMasterPatch As System.Windows.Forms.TabPage
     Friend WithEvents TabDevice As System.Windows.Forms.TabPage
@@ -73,10 +66,6 @@ Partial Public Class Form1
     Friend WithEvents Pedal_Button_Copy As System.Windows.Forms.Button
     Friend WithEvents Patch_Button_MIDI_Paste As System.Windows.Forms.Button
     Friend WithEvents Patch_Button_MIDI_Copy As System.Windows.Forms.Button
-    ''' <summary>
-    ''' A Windows Forms Timer raises Tick on the UI thread. Its handler can therefore touch the
-    ''' controls directly, but the UI does not respond while the handler runs.
-    ''' </summary>
     Friend WithEvents Foot_Timer_drag As System.Windows.Forms.Timer
     Friend WithEvents Foot_Label_holdbuttons As System.Windows.Forms.Label
     Friend WithEvents Panel1 As System.Windows.Forms.Panel
@@ -115,17 +104,8 @@ Partial Public Class Form1
     Friend WithEvents Label18 As System.Windows.Forms.Label
 #End Region
 
-    ''' <summary>
-    ''' A Const is fixed at compile time and substituted where it is used, so changing the shown
-    ''' text means editing this literal and rebuilding.
-    ''' </summary>
     Private Const version_string As String = "Version 0.8a"
     Private BS_Master As PBObjects.Master_BS_Data
-    ''' <summary>
-    ''' None of these indexes has an initializer, so all start at 0. That is also the first
-    ''' index of a zero-based list, so these declarations alone cannot tell "nothing chosen"
-    ''' apart from "first item chosen".
-    ''' </summary>
     Private currentDeviceNum As Integer
     Private currentMapNum As Integer
     Private currentPatch As Integer
@@ -138,40 +118,13 @@ Partial Public Class Form1
     Private currentPedal As Integer
     Private currentPedalPatch As Integer
     Private currentFootSwitch As Integer
-    ''' <summary>
-    ''' This starts as Nothing and stays so until a button is assigned, so any read before then
-    ''' must allow for Nothing.
-    ''' </summary>
     Private currentPHYSICALfootSwitch As System.Windows.Forms.Button
-    ''' <summary>
-    ''' Both flags start False.
-    ''' </summary>
     Private ShiftKeyDown As Boolean
     Private Drag As Boolean
-    ''' <summary>
-    ''' After sizing, each element is Nothing until a Button is stored in it.
-    ''' </summary>
     Private Foot_buttons() As System.Windows.Forms.Button
-    ''' <summary>
-    ''' This is typed as Object, so each member access or operator on it is bound at run time.
-    ''' Under Option Strict On such uses do not compile. Under Option Strict Off a value of the
-    ''' wrong type fails only when it is used.
-    ''' </summary>
     Private Copied_MIDI_Settings As Object
-    ''' <summary>
-    ''' This is also an Object with no initializer, so it holds Nothing until assigned, and any
-    ''' arithmetic on it is late-bound.
-    ''' </summary>
     Private time_counter As Object
-    ''' <summary>
-    ''' Short holds -32768 to 32767. Assigning a larger result, such as 32767 + 1, throws
-    ''' OverflowException unless integer overflow checks are removed in the project settings.
-    ''' </summary>
     Private max_bank As Short
-    ''' <summary>
-    ''' This is the only Public field, so code outside the assembly can read and overwrite it.
-    ''' Being a plain field rather than a property, it accepts any Integer.
-    ''' </summary>
     Public Device_ID As Integer
 
 End Class
