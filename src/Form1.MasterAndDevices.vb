@@ -25,6 +25,7 @@ Partial Public Class Form1
         Dim relay_box As CheckBox
         Dim i As Integer
         For i = 0 To 7
+            relay_box = New CheckBox
             Select Case i
                 Case 0 : relay_box = Relay_CheckBox1
                 Case 1 : relay_box = Relay_CheckBox2

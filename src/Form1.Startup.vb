@@ -1,6 +1,6 @@
 Imports System
 Imports System.IO.Ports
-Imports PBObjects
+Imports WindowsApplication1.PBObjects
 
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
